@@ -1,0 +1,6 @@
+''' <summary>
+''' All tag bindings and control behaviour are set in the designer partial.
+''' </summary>
+Public Class FormTextBoxes
+
+End Class
