@@ -29,7 +29,7 @@ Public Class FormConfigureSystemErrors
         If NetworkNodes.GetLength(0) >= 1 Then
 
             'loop thru all nodes in array
-            For Each networknode In NetworkNodes
+            For Each networknode As String In NetworkNodes
 
                 'add the node to the combo box
                 ComboBoxNetworkNodes.Items.Add(networknode)

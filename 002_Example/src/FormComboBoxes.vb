@@ -1,0 +1,2 @@
+Public Class FormComboBoxes
+End Class

@@ -1,0 +1,2 @@
+Public Class FormConfigureAlarmLogging
+End Class

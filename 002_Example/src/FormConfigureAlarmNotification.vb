@@ -1,0 +1,2 @@
+Public Class FormConfigureAlarmNotification
+End Class

@@ -1,0 +1,2 @@
+Public Class FormConfigureCSV
+End Class

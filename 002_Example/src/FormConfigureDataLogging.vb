@@ -1,0 +1,2 @@
+Public Class FormConfigureDataLogging
+End Class

@@ -1,0 +1,2 @@
+Public Class FormConfigureDriverInterfaces
+End Class

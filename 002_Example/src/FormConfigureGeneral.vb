@@ -1,0 +1,2 @@
+Public Class FormConfigureGeneral
+End Class

@@ -1,0 +1,2 @@
+Public Class FormConfigureRecipes
+End Class

@@ -1,0 +1,2 @@
+Public Class FormConfigureReports
+End Class

@@ -1,0 +1,2 @@
+Public Class FormConfigureTags
+End Class

@@ -1,0 +1,2 @@
+Public Class FormListBoxes
+End Class

@@ -1,0 +1,2 @@
+Public Class FormNetworkNode
+End Class

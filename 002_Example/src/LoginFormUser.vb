@@ -1,0 +1,2 @@
+Public Class LoginFormUser
+End Class
