@@ -113,9 +113,11 @@ Namespace OPCControls
             container.Add(Me)
         End Sub
 
-
+        ''' <summary>Writes the tags in order, each with its own time stamp.</summary>
         Public Sub WriteTags(ByVal TagNames() As String, ByVal Values() As Object, ByVal TimeStamps() As Date)
-            Throw New NotImplementedException()
+            For i As Integer = 0 To TagNames.Length - 1
+                OPCControlsNetworkNodes.Aliases.Write(TagNames(i), Values(i), TimeStamps(i))
+            Next
         End Sub
     End Class
 
@@ -253,9 +255,11 @@ Namespace OPCControls
             container.Add(Me)
         End Sub
 
+        ''' <summary>The node aliases of this library, which all its controls and components read through.</summary>
+        Friend Shared ReadOnly Aliases As New StandIn.NodeAliases
 
         Public Sub AddNetworkNodeAlias(ByVal AliasName As String, ByVal NetworkNode As String)
-            Throw New NotImplementedException()
+            Aliases.Add(AliasName, NetworkNode)
         End Sub
     End Class
 

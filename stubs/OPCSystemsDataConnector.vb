@@ -79,9 +79,11 @@ Namespace OPCSystemsDataConnector
             container.Add(Me)
         End Sub
 
+        ''' <summary>The node aliases of this library, which all its controls and components read through.</summary>
+        Friend Shared ReadOnly Aliases As New StandIn.NodeAliases
 
         Public Sub AddNetworkNodeAlias(ByVal AliasName As String, ByVal NetworkNode As String)
-            Throw New NotImplementedException()
+            Aliases.Add(AliasName, NetworkNode)
         End Sub
     End Class
 
