@@ -2,7 +2,7 @@
 ' Only the members that the program's files use.
 Namespace OPCSystems
 
-    Public Class OPCSystemsComponent
+    Partial Public Class OPCSystemsComponent
         Inherits System.ComponentModel.Component
 
         Public Sub New()
@@ -13,15 +13,6 @@ Namespace OPCSystems
         End Sub
 
 
-        Public Function LogIn(ByVal UserName As String, ByVal Password As String) As String
-            Throw New NotImplementedException()
-        End Function
-        Public Sub LogOff()
-            Throw New NotImplementedException()
-        End Sub
-        Public Sub AddAlarms(ByVal AlarmIDName() As String, ByVal AlarmObjectType() As String, ByVal AlarmSource() As String, ByVal AlarmGroup() As Integer, ByVal AlarmText() As String, ByVal AlarmActive() As Boolean, ByVal AlarmValue() As Double, ByVal AlarmDateTime() As Date, ByVal AlarmPriority() As Integer, ByVal AlarmDigitalEvent() As Boolean, ByVal AlarmValueBasedEventDisabled() As Boolean, ByVal NetworkNode As String, ByRef ErrorString As String)
-            Throw New NotImplementedException()
-        End Sub
         Public Function GetNetworkNodes() As String()
             Throw New NotImplementedException()
         End Function
@@ -92,54 +83,6 @@ Namespace OPCSystems
             Throw New NotImplementedException()
         End Function
         Public Function GetSystemErrors(ByVal SystemType As String, ByVal Group As String, ByVal Category As String, ByRef IsActive() As Boolean, ByVal NetworkNode As String, ByRef ErrorString As String) As String()
-            Throw New NotImplementedException()
-        End Function
-        Public Function GetSecurityGroupNames(ByVal NetworkNode As String, ByRef ResultString As String) As String()
-            Throw New NotImplementedException()
-        End Function
-        Public Function GetSecurityUserNames(ByVal NetworkNode As String, ByRef ResultString As String) As String()
-            Throw New NotImplementedException()
-        End Function
-        Public Function AddSecurityGroup(ByVal SecurityGroup As String, ByVal NetworkNode As String, ByRef ResultString As String) As Integer
-            Throw New NotImplementedException()
-        End Function
-        Public Function RemoveSecurityGroup(ByVal SecurityGroup As String, ByVal NetworkNode As String, ByRef ResultString As String) As Integer
-            Throw New NotImplementedException()
-        End Function
-        Public Function AddSecurityUser(ByVal UserName As String, ByVal NetworkNode As String, ByRef ResultString As String) As Integer
-            Throw New NotImplementedException()
-        End Function
-        Public Function RemoveSecurityUser(ByVal UserName As String, ByVal NetworkNode As String, ByRef ResultString As String) As Integer
-            Throw New NotImplementedException()
-        End Function
-        Public Function GetSecurityParameterStrings(ByVal NetworkNode As String) As String()
-            Throw New NotImplementedException()
-        End Function
-        Public Function GetSecurityUserParameterStrings(ByVal NetworkNode As String) As String()
-            Throw New NotImplementedException()
-        End Function
-        Public Function GetSecurity_Parameter_Value(ByVal Parameter As String, ByVal SecurityGroup As String, ByVal NetworkNode As String, ByRef ResultString As String) As Object
-            Throw New NotImplementedException()
-        End Function
-        Public Function GetSecurity_Parameter_Values(ByVal SecurityGroup As String, ByVal NetworkNode As String, ByRef ResultString As String) As Object()
-            Throw New NotImplementedException()
-        End Function
-        Public Function SetSecurity_Parameter_Value(ByVal Parameter As String, ByVal Value As Object, ByVal SecurityGroup As String, ByVal NetworkNode As String, ByRef ResultString As String) As Integer
-            Throw New NotImplementedException()
-        End Function
-        Public Function GetSecurityUser_Parameter_Value(ByVal Parameter As String, ByVal UserName As String, ByVal NetworkNode As String, ByRef ResultString As String) As Object
-            Throw New NotImplementedException()
-        End Function
-        Public Function GetSecurityUser_Parameter_Values(ByVal UserName As String, ByVal NetworkNode As String, ByRef ResultString As String) As Object()
-            Throw New NotImplementedException()
-        End Function
-        Public Function SetSecurityUser_Parameter_Value(ByVal Parameter As String, ByVal Value As Object, ByVal UserName As String, ByVal NetworkNode As String, ByRef ResultString As String) As Integer
-            Throw New NotImplementedException()
-        End Function
-        Public Function SaveSecurityConfiguration(ByVal FilePath As String, ByVal NetworkNode As String, ByRef ResultString As String) As Integer
-            Throw New NotImplementedException()
-        End Function
-        Public Function LoadSecurityConfiguration(ByVal FilePath As String, ByVal NetworkNode As String, ByRef ResultString As String) As Integer
             Throw New NotImplementedException()
         End Function
     End Class
