@@ -25,11 +25,42 @@ Namespace OPCAlarmControl
         Public Property WPFAlarmNetworkNodes As System.Collections.Generic.List(Of ClassAlarmNetworkNode)
         Public Property WatchDogRate As Long
 
+        Private ReadOnly m_Login As New StandIn.Login
+        Private ReadOnly m_List As New System.Windows.Forms.ListView With {.Dock = System.Windows.Forms.DockStyle.Fill, .View = System.Windows.Forms.View.Details, .FullRowSelect = True}
+        Private WithEvents m_Timer As New System.Windows.Forms.Timer With {.Interval = 1000}
+
+        ''' <summary>The alarms of the nodes are shown as a plain list (time, ID, text, active), refreshed each second.</summary>
+        Public Sub New()
+            For Each column As String In {"Time", "ID", "Text", "Active"}
+                m_List.Columns.Add(column, 150)
+            Next
+            Controls.Add(m_List)
+            m_Timer.Start()
+        End Sub
+
+        Private Sub m_Timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles m_Timer.Tick
+            m_List.BeginUpdate()
+            m_List.Items.Clear()
+            ' Every node that reaches the stand-in reaches the same service, so its alarms are shown once.
+            If AlarmNetworkNodes IsNot Nothing AndAlso AlarmNetworkNodes.Any(AddressOf StandIn.DataService.Reached) Then
+                For Each alarm As StandIn.Alarm In StandIn.DataService.Alarms.Values
+                    Dim time As String = If(AlarmColumns.DateTimeFormat = "", alarm.DateTime.ToString(), alarm.DateTime.ToString(AlarmColumns.DateTimeFormat))
+                    m_List.Items.Add(New System.Windows.Forms.ListViewItem({time, alarm.ID, alarm.Text, alarm.Active.ToString()}))
+                Next
+            End If
+            m_List.EndUpdate()
+        End Sub
+
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing Then m_Timer.Dispose()
+            MyBase.Dispose(disposing)
+        End Sub
+
         Public Function LogIn(ByVal UserName As String, ByVal Password As String) As String
-            Throw New NotImplementedException()
+            Return m_Login.LogIn(UserName, Password)
         End Function
         Public Sub LogOff()
-            Throw New NotImplementedException()
+            m_Login.LogOff()
         End Sub
     End Class
 

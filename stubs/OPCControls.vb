@@ -234,14 +234,16 @@ Namespace OPCControls
         End Sub
 
 
+        Private ReadOnly m_Login As New StandIn.Login
+
         Public Function LogIn(ByVal UserName As String, ByVal Password As String) As String
-            Throw New NotImplementedException()
+            Return m_Login.LogIn(UserName, Password)
         End Function
         Public Sub LogOff()
-            Throw New NotImplementedException()
+            m_Login.LogOff()
         End Sub
         Public Function CurrentUser() As String
-            Throw New NotImplementedException()
+            Return m_Login.CurrentUser
         End Function
     End Class
 

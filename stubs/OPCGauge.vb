@@ -13,11 +13,13 @@ Namespace OPCGauge
         End Sub
 
 
+        Private ReadOnly m_Login As New StandIn.Login
+
         Public Function LogIn(ByVal UserName As String, ByVal Password As String) As String
-            Throw New NotImplementedException()
+            Return m_Login.LogIn(UserName, Password)
         End Function
         Public Sub LogOff()
-            Throw New NotImplementedException()
+            m_Login.LogOff()
         End Sub
     End Class
 

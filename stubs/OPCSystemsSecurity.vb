@@ -1,64 +1,119 @@
 ' Stand-in for the OPCSystems library (configuration component of the data service), which can't be
-' had here: its log in, security and alarm calls.
+' had here: its log in, security and alarm calls, on the stand-in data service (DataServiceSecurity.vb).
+Imports StandIn
+
 Namespace OPCSystems
 
     Partial Public Class OPCSystemsComponent
+        Private ReadOnly m_Login As New Login
+
         Public Function LogIn(ByVal UserName As String, ByVal Password As String) As String
-            Throw New NotImplementedException()
+            Return m_Login.LogIn(UserName, Password)
         End Function
         Public Sub LogOff()
-            Throw New NotImplementedException()
+            m_Login.LogOff()
         End Sub
+
+        ''' <summary>Adds or replaces alarms by their IDs; the arrays hold one entry an alarm.</summary>
         Public Sub AddAlarms(ByVal AlarmIDName() As String, ByVal AlarmObjectType() As String, ByVal AlarmSource() As String, ByVal AlarmGroup() As Integer, ByVal AlarmText() As String, ByVal AlarmActive() As Boolean, ByVal AlarmValue() As Double, ByVal AlarmDateTime() As Date, ByVal AlarmPriority() As Integer, ByVal AlarmDigitalEvent() As Boolean, ByVal AlarmValueBasedEventDisabled() As Boolean, ByVal NetworkNode As String, ByRef ErrorString As String)
-            Throw New NotImplementedException()
+            If Not DataService.Reached(NetworkNode) Then
+                ErrorString = NotReached(NetworkNode)
+                Exit Sub
+            End If
+            Dim arrays() As Array = {AlarmObjectType, AlarmSource, AlarmGroup, AlarmText, AlarmActive, AlarmValue, AlarmDateTime, AlarmPriority, AlarmDigitalEvent, AlarmValueBasedEventDisabled}
+            If arrays.Any(Function(a) a Is Nothing OrElse a.Length <> AlarmIDName.Length) Then
+                ErrorString = "The alarm arrays are not all of the same length"
+                Exit Sub
+            End If
+            For i As Integer = 0 To AlarmIDName.Length - 1
+                DataService.Alarms(AlarmIDName(i)) = New Alarm With {.ID = AlarmIDName(i), .Text = AlarmText(i), .Active = AlarmActive(i), .DateTime = AlarmDateTime(i)}
+            Next
+            ErrorString = "Success"
         End Sub
+
+        Private Shared Function NotReached(ByVal NetworkNode As String) As String
+            Return "Network node " & NetworkNode & " not reached"
+        End Function
+
+        ''' <summary>
+        ''' Ends a security call: gives 1 with "Success", 0 with the reason, or -1 for a node not reached,
+        ''' and records it for the system errors (failures always, successes when it changes something).
+        ''' </summary>
+        Private Shared Function Reply(ByVal CallName As String, ByVal Reason As String, ByVal NetworkNode As String, ByRef ResultString As String, ByVal IsChange As Boolean) As Integer
+            Dim reached As Boolean = DataService.Reached(NetworkNode)
+            If Not reached Then Reason = NotReached(NetworkNode)
+            ResultString = If(Reason, "Success")
+            If Reason IsNot Nothing OrElse IsChange Then DataService.Record("OPCSystems", "Security", CallName, Reason IsNot Nothing, CallName & ": " & ResultString)
+            If Not reached Then Return -1
+            Return If(Reason Is Nothing, 1, 0)
+        End Function
+
+        ''' <summary>Runs a change that returns Nothing or its reason, on a node that is reached.</summary>
+        Private Shared Function Change(ByVal CallName As String, ByVal Action As Func(Of String), ByVal NetworkNode As String, ByRef ResultString As String) As Integer
+            Return Reply(CallName, If(DataService.Reached(NetworkNode), Action(), Nothing), NetworkNode, ResultString, True)
+        End Function
+
         Public Function GetSecurityGroupNames(ByVal NetworkNode As String, ByRef ResultString As String) As String()
-            Throw New NotImplementedException()
+            Reply("GetSecurityGroupNames", Nothing, NetworkNode, ResultString, False)
+            Return If(DataService.Reached(NetworkNode), DataService.SecurityGroups.Items.Keys.ToArray(), New String() {})
         End Function
         Public Function GetSecurityUserNames(ByVal NetworkNode As String, ByRef ResultString As String) As String()
-            Throw New NotImplementedException()
+            Reply("GetSecurityUserNames", Nothing, NetworkNode, ResultString, False)
+            Return If(DataService.Reached(NetworkNode), DataService.SecurityUsers.Items.Keys.ToArray(), New String() {})
         End Function
         Public Function AddSecurityGroup(ByVal SecurityGroup As String, ByVal NetworkNode As String, ByRef ResultString As String) As Integer
-            Throw New NotImplementedException()
+            Return Change("AddSecurityGroup", Function() DataService.SecurityGroups.Add(SecurityGroup), NetworkNode, ResultString)
         End Function
         Public Function RemoveSecurityGroup(ByVal SecurityGroup As String, ByVal NetworkNode As String, ByRef ResultString As String) As Integer
-            Throw New NotImplementedException()
+            Return Change("RemoveSecurityGroup", Function() DataService.SecurityGroups.Remove(SecurityGroup), NetworkNode, ResultString)
         End Function
         Public Function AddSecurityUser(ByVal UserName As String, ByVal NetworkNode As String, ByRef ResultString As String) As Integer
-            Throw New NotImplementedException()
+            Return Change("AddSecurityUser", Function() DataService.SecurityUsers.Add(UserName), NetworkNode, ResultString)
         End Function
         Public Function RemoveSecurityUser(ByVal UserName As String, ByVal NetworkNode As String, ByRef ResultString As String) As Integer
-            Throw New NotImplementedException()
+            Return Change("RemoveSecurityUser", Function() DataService.SecurityUsers.Remove(UserName), NetworkNode, ResultString)
         End Function
         Public Function GetSecurityParameterStrings(ByVal NetworkNode As String) As String()
-            Throw New NotImplementedException()
+            Return If(DataService.Reached(NetworkNode), DataService.SecurityGroups.Parameters.ToArray(), New String() {})
         End Function
         Public Function GetSecurityUserParameterStrings(ByVal NetworkNode As String) As String()
-            Throw New NotImplementedException()
+            Return If(DataService.Reached(NetworkNode), DataService.SecurityUsers.Parameters.ToArray(), New String() {})
         End Function
         Public Function GetSecurity_Parameter_Value(ByVal Parameter As String, ByVal SecurityGroup As String, ByVal NetworkNode As String, ByRef ResultString As String) As Object
-            Throw New NotImplementedException()
+            Dim reason As String = Nothing
+            Dim value As Object = If(DataService.Reached(NetworkNode), DataService.SecurityGroups.Value(Parameter, SecurityGroup, reason), Nothing)
+            Reply("GetSecurity_Parameter_Value", reason, NetworkNode, ResultString, False)
+            Return value
         End Function
         Public Function GetSecurity_Parameter_Values(ByVal SecurityGroup As String, ByVal NetworkNode As String, ByRef ResultString As String) As Object()
-            Throw New NotImplementedException()
+            Dim reason As String = Nothing
+            Dim values() As Object = If(DataService.Reached(NetworkNode), DataService.SecurityGroups.Values(SecurityGroup, reason)?.ToArray(), Nothing)
+            Reply("GetSecurity_Parameter_Values", reason, NetworkNode, ResultString, False)
+            Return values
         End Function
         Public Function SetSecurity_Parameter_Value(ByVal Parameter As String, ByVal Value As Object, ByVal SecurityGroup As String, ByVal NetworkNode As String, ByRef ResultString As String) As Integer
-            Throw New NotImplementedException()
+            Return Change("SetSecurity_Parameter_Value", Function() DataService.SecurityGroups.SetValue(Parameter, Value, SecurityGroup), NetworkNode, ResultString)
         End Function
         Public Function GetSecurityUser_Parameter_Value(ByVal Parameter As String, ByVal UserName As String, ByVal NetworkNode As String, ByRef ResultString As String) As Object
-            Throw New NotImplementedException()
+            Dim reason As String = Nothing
+            Dim value As Object = If(DataService.Reached(NetworkNode), DataService.SecurityUsers.Value(Parameter, UserName, reason), Nothing)
+            Reply("GetSecurityUser_Parameter_Value", reason, NetworkNode, ResultString, False)
+            Return value
         End Function
         Public Function GetSecurityUser_Parameter_Values(ByVal UserName As String, ByVal NetworkNode As String, ByRef ResultString As String) As Object()
-            Throw New NotImplementedException()
+            Dim reason As String = Nothing
+            Dim values() As Object = If(DataService.Reached(NetworkNode), DataService.SecurityUsers.Values(UserName, reason)?.ToArray(), Nothing)
+            Reply("GetSecurityUser_Parameter_Values", reason, NetworkNode, ResultString, False)
+            Return values
         End Function
         Public Function SetSecurityUser_Parameter_Value(ByVal Parameter As String, ByVal Value As Object, ByVal UserName As String, ByVal NetworkNode As String, ByRef ResultString As String) As Integer
-            Throw New NotImplementedException()
+            Return Change("SetSecurityUser_Parameter_Value", Function() DataService.SecurityUsers.SetValue(Parameter, Value, UserName), NetworkNode, ResultString)
         End Function
         Public Function SaveSecurityConfiguration(ByVal FilePath As String, ByVal NetworkNode As String, ByRef ResultString As String) As Integer
-            Throw New NotImplementedException()
+            Return Change("SaveSecurityConfiguration", Function() DataService.SaveSecurity(FilePath), NetworkNode, ResultString)
         End Function
         Public Function LoadSecurityConfiguration(ByVal FilePath As String, ByVal NetworkNode As String, ByRef ResultString As String) As Integer
-            Throw New NotImplementedException()
+            Return Change("LoadSecurityConfiguration", Function() DataService.LoadSecurity(FilePath), NetworkNode, ResultString)
         End Function
     End Class
 

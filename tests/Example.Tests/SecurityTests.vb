@@ -1,0 +1,108 @@
+Imports System.IO
+
+Public Class SecurityTests
+    Private Shared Function OpenSecurity(ByVal main As FormMain) As FormConfigureSecurity
+        main.ToolStripMenuItemSecurity.PerformClick()
+        Return main.MdiChildren.OfType(Of FormConfigureSecurity).Single()
+    End Function
+
+    Private Shared Function Items(ByVal box As ComboBox) As String()
+        Return box.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray()
+    End Function
+
+    ''' <summary>Clicks Log In and answers the log-in dialog with the user and password.</summary>
+    Private Shared Function LogIn(ByVal main As FormMain, ByVal user As String, ByVal password As String) As List(Of String)
+        Return Dialogs(Sub() main.ToolStripMenuItemLogIn.PerformClick(),
+                       Sub(f)
+                           Dim dialog = CType(f, LoginFormUser)
+                           dialog.UsernameTextBox.Text = user
+                           dialog.PasswordTextBox.Text = password
+                           dialog.OK.PerformClick()
+                       End Sub)
+    End Function
+
+    <Fact>
+    Public Sub UserAddedInSecurityLogsInAndOff()
+        UI.Run(Sub()
+                   Dim main = StartMain()
+                   Dim security = OpenSecurity(main)
+                   security.TextBoxSecurityUserName.Text = "job4user"
+                   security.ButtonAddSecurityUser.PerformClick()
+                   Try
+                       security.TextBoxUserParameter.Text = "Password"
+                       security.TextBoxUserValueToSet.Text = "secret"
+                       security.ButtonSetSecurityUser_Parameter_Value.PerformClick()
+
+                       Assert.Equal({"Cannot Log In to Application|Invalid User Name"}, LogIn(main, "", ""))
+                       Assert.Contains("Log In nobody|Invalid User Name", LogIn(main, "nobody", "secret"))
+                       Assert.Contains("Log In job4user|Invalid Password", LogIn(main, "job4user", "wrong"))
+                       Assert.True(main.ToolStripMenuItemLogIn.Available)
+
+                       Assert.Empty(LogIn(main, "job4user", "secret"))
+                       Assert.Equal("job4user", main.ToolStripTextBoxCurrentUser.Text)
+                       Assert.False(main.ToolStripMenuItemLogIn.Available)
+                       Assert.True(main.ToolStripMenuItemLogOff.Available)
+
+                       main.ToolStripMenuItemLogOff.PerformClick()
+                       Assert.Equal("", main.ToolStripTextBoxCurrentUser.Text)
+                       Assert.True(main.ToolStripMenuItemLogIn.Available)
+                       Assert.False(main.ToolStripMenuItemLogOff.Available)
+                   Finally
+                       security.ButtonRemoveSecurityUser.PerformClick()
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GroupsAndUsersAreListedSetAndSavedToAFile()
+        Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        Try
+            UI.Run(Sub()
+                       Dim f = OpenSecurity(StartMain())
+                       f.TextBoxSecurityGroup.Text = "job39group"
+                       f.ButtonAddSecurityGroup.PerformClick()
+                       Assert.Equal("Group successfully added.", f.LabelAddSecurityGroupResult.Text)
+                       f.ButtonGetSecurityGroupNames.PerformClick()
+                       f.ComboBoxGetSecurityGroupNames.SelectedItem = "job39group"
+                       f.ButtonGetSecurityParameterStrings.PerformClick()
+                       f.TextBoxValueToSet.Text = "Operators"
+                       f.ButtonSetSecurity_Parameter_Value.PerformClick()
+                       Assert.Equal("Parameter Successfully Updated.", f.LabelSetSecurity_Parameter_ValueResult.Text)
+                       f.ButtonGetSecurity_Parameter_Value.PerformClick()
+                       Assert.Equal("Operators", f.LabelGetSecurity_Parameter_ValueResult.Text)
+
+                       f.TextBoxSecurityUserName.Text = "job39user"
+                       f.ButtonAddSecurityUser.PerformClick()
+                       Assert.Equal("User successfully added.", f.LabelAddSecurityUserResult.Text)
+                       f.ButtonGetSecurityUserNames.PerformClick()
+                       f.ComboBoxGetSecurityUserNames.SelectedItem = "job39user"
+                       f.ButtonGetSecurityUserParameterStrings.PerformClick()
+                       f.TextBoxUserParameter.Text = "SecurityGroup"
+                       f.TextBoxUserValueToSet.Text = "job39group"
+                       f.ButtonSetSecurityUser_Parameter_Value.PerformClick()
+                       f.ButtonGetSecurityUser_Parameter_Value.PerformClick()
+                       Assert.Equal("job39group", f.LabelGetSecurityUser_Parameter_ValueResult.Text)
+
+                       f.TextBoxFilePath.Text = Path.Combine(folder, "Configuration.Security")
+                       Assert.Empty(Dialogs(Sub() f.ButtonSaveSecurityConfiguration.PerformClick()))
+                       f.ButtonRemoveSecurityUser.PerformClick()
+                       f.ButtonRemoveSecurityGroup.PerformClick()
+                       Assert.Equal("Group successfully removed.", f.LabelRemoveSecurityGroupResult.Text)
+                       f.ButtonGetSecurityGroupNames.PerformClick()
+                       Assert.DoesNotContain("job39group", Items(f.ComboBoxGetSecurityGroupNames))
+
+                       Assert.Empty(Dialogs(Sub() f.ButtonLoadSecurityConfiguration.PerformClick()))
+                       f.ButtonGetSecurity_Parameter_Values.PerformClick()
+                       Assert.Equal({"job39group", "Operators", "False"}, Items(f.ComboBoxGetSecurity_Parameter_Values))
+                       f.ButtonGetSecurityUser_Parameter_Values.PerformClick()
+                       Assert.Equal({"job39user", "", "job39group"}, Items(f.ComboBoxGetSecurityUser_Parameter_Values))
+                       f.ButtonRemoveSecurityUser.PerformClick()
+                       Assert.Equal("User successfully removed.", f.LabelRemoveSecurityUserResult.Text)
+                       f.ButtonRemoveSecurityGroup.PerformClick()
+                   End Sub)
+        Finally
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+End Class
