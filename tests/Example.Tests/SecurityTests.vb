@@ -105,4 +105,55 @@ Public Class SecurityTests
             Directory.Delete(folder, True)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub SecurityCallsShowTheirReasons()
+        UI.Run(Sub()
+                   Dim f = OpenSecurity(StartMain())
+                   f.TextBoxSecurityGroup.Text = "errorgroup"
+                   f.ButtonAddSecurityGroup.PerformClick()
+                   Try
+                       f.ButtonAddSecurityGroup.PerformClick()
+                       Assert.Equal("Security group errorgroup already exists", f.LabelAddSecurityGroupResult.Text)
+                       Dim recorded = StandIn.DataService.SystemErrors.Last()
+                       Assert.True(recorded.Failed AndAlso recorded.Category = "AddSecurityGroup")
+                       f.TextBoxSecurityUserName.Text = "nouser"
+                       f.ButtonRemoveSecurityUser.PerformClick()
+                       Assert.Equal("Security user nouser does not exist", f.LabelRemoveSecurityUserResult.Text)
+                       f.TextBoxParameter.Text = "AllowWrite"
+                       f.TextBoxValueToSet.Text = "maybe"
+                       f.ButtonSetSecurity_Parameter_Value.PerformClick()
+                       Assert.Equal("Value maybe is not a Boolean for parameter AllowWrite", f.LabelSetSecurity_Parameter_ValueResult.Text)
+                       f.TextBoxParameter.Text = "Colour"
+                       f.ButtonGetSecurity_Parameter_Value.PerformClick()
+                       Assert.Equal("Parameter Colour does not exist", f.LabelGetSecurity_Parameter_ValueResult.Text)
+                       f.TextBoxNetworkNode.Text = "plant-node"
+                       f.ButtonRemoveSecurityGroup.PerformClick()
+                       Assert.Equal("OPC Systems Service not reached.", f.LabelRemoveSecurityGroupResult.Text)
+                   Finally
+                       f.TextBoxNetworkNode.Text = "localhost"
+                       f.ButtonRemoveSecurityGroup.PerformClick()
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SecurityFileThatCannotBeWrittenOrReadShowsTheReason()
+        Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        Try
+            UI.Run(Sub()
+                       Dim f = OpenSecurity(StartMain())
+                       f.TextBoxFilePath.Text = Path.Combine(folder, "missing", "Configuration.Security")
+                       Assert.StartsWith("Error|", Dialogs(Sub() f.ButtonSaveSecurityConfiguration.PerformClick()).Single())
+                       Assert.StartsWith("Error|", Dialogs(Sub() f.ButtonLoadSecurityConfiguration.PerformClick()).Single())
+                       f.TextBoxFilePath.Text = Path.Combine(folder, "other.txt")
+                       File.WriteAllText(f.TextBoxFilePath.Text, "not security")
+                       Assert.Equal({"Error|" & f.TextBoxFilePath.Text & " is not a security configuration file"},
+                                    Dialogs(Sub() f.ButtonLoadSecurityConfiguration.PerformClick()))
+                   End Sub)
+        Finally
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
 End Class
