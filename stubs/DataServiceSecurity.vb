@@ -93,39 +93,38 @@ Namespace StandIn
             Return found
         End Function
 
+        Private Function IndexOf(ByVal Parameter As String, ByRef Reason As String) As Integer
+            Dim index As Integer = Array.FindIndex(Parameters, Function(p) p.Equals(Parameter, StringComparison.OrdinalIgnoreCase))
+            If index < 0 AndAlso Reason Is Nothing Then Reason = "Parameter " & Parameter & " does not exist"
+            Return index
+        End Function
+
         Public Function Value(ByVal Parameter As String, ByVal Name As String, ByRef Reason As String) As Object
             Dim found() As Object = Values(Name, Reason)
-            If found Is Nothing Then Return Nothing
-            Dim index As Integer = Array.FindIndex(Parameters, Function(p) p.Equals(Parameter, StringComparison.OrdinalIgnoreCase))
-            If index < 0 Then
-                Reason = "Parameter " & Parameter & " does not exist"
-                Return Nothing
-            End If
+            Dim index As Integer = IndexOf(Parameter, Reason)
+            If Reason IsNot Nothing Then Return Nothing
             Return found(index)
         End Function
 
         ''' <summary>Sets a parameter to the value turned into its type; setting the name renames.</summary>
         Public Function SetValue(ByVal Parameter As String, ByVal Value As Object, ByVal Name As String) As String
             Dim reason As String = Nothing
-            Me.Value(Parameter, Name, reason)
+            Dim found() As Object = Values(Name, reason)
+            Dim index As Integer = IndexOf(Parameter, reason)
             If reason IsNot Nothing Then Return reason
-            Dim index As Integer = Array.FindIndex(Parameters, Function(p) p.Equals(Parameter, StringComparison.OrdinalIgnoreCase))
             Dim converted As Object
             Try
                 converted = DataService.Convert(Value, m_Types(index))
             Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
                 Return "Value " & CStr(Value) & " is not a " & m_Types(index) & " for parameter " & Parameters(index)
             End Try
-            Dim values() As Object = Items(Name)
             If index = 0 Then
-                If Not CStr(converted).Equals(Name, StringComparison.OrdinalIgnoreCase) Then
-                    reason = Add(CStr(converted))
-                    If reason IsNot Nothing Then Return reason
-                    Items.Remove(Name)
-                End If
-                Items(CStr(converted)) = values
+                If Not CStr(converted).Equals(Name, StringComparison.OrdinalIgnoreCase) Then reason = Add(CStr(converted))
+                If reason IsNot Nothing Then Return reason
+                Items.Remove(Name)
+                Items(CStr(converted)) = found
             End If
-            values(index) = converted
+            found(index) = converted
             Return Nothing
         End Function
 
