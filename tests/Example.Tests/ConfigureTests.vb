@@ -60,7 +60,7 @@ Public Class ConfigureTests
                    Assert.Equal("The group name is empty.", form.LabelAddGroupResult.Text)
                    form.TextBoxReferenceGroup.Text = "No Such Group"
                    Assert.Equal({"Error|Reference group No Such Group not found."}, Dialogs(Sub() form.ButtonGetGroupNames.PerformClick()))
-                   ' A tag keeps its group when the group is renamed, and goes when it is removed.
+                   ' A group's tags move with it when it is renamed and go when it is removed.
                    DataService.AddTag("Job37 Errors.Tag", "Integer")
                    form.TextBoxReferenceGroup.Text = ""
                    form.TextBoxGroup.Text = "Job37 Errors"
@@ -82,6 +82,8 @@ Public Class ConfigureTests
                    Dim result As String = ""
                    ModuleNetworkNode.OPCSystemsComponent1.DataLoggingCSVImport({"Logging Group Name,Logging Type", "Job38 Logging,EventDriven"}, "", result)
                    ModuleNetworkNode.OPCSystemsComponent1.SetDataLogging_Parameter_Value("DBFields", New Object() {2, 1, "Level", New String() {"Tanks.Tank 1.Level.Value"}, "Float", 100}, "Job38 Logging", "", result)
+                   ' A group without tags holds no trend points.
+                   DataService.Groups.Add("Tanks.Job38 Empty")
                    Dim main = StartMain()
                    Dim form = Open(Of FormConfigureTrendPoints)(main, main.ToolStripMenuItemConfigureTrendPoints)
                    form.ButtonGetNetworkNodes.PerformClick()
@@ -102,6 +104,7 @@ Public Class ConfigureTests
                    form.ButtonGetHistoryTagNames.PerformClick()
                    Assert.Equal({"Tanks.Tank 1.Level.Value"}, Texts(form.ComboBoxGetHistoryTagNames.Items))
                    DataService.LoggingGroups.Remove("Job38 Logging")
+                   DataService.Groups.Remove("Tanks.Job38 Empty")
                End Sub)
     End Sub
 
@@ -112,7 +115,7 @@ Public Class ConfigureTests
                    Dim form = Open(Of FormConfigureTrendPoints)(main, main.ToolStripMenuItemConfigureTrendPoints)
                    form.TextBoxReferenceGroup.Text = "No Such Group"
                    Assert.Equal({"Error|Reference group No Such Group not found."}, Dialogs(Sub() form.ButtonGetAllTrendPointTagNames.PerformClick()))
-                   ' A Boolean tag has no numeric parameter; an unknown tag has none at all.
+                   ' A Boolean tag has no numeric parameter.
                    form.TextBoxReferenceGroup.Text = "Tanks"
                    form.TextBoxTag.Text = "Pump"
                    form.ButtonGetTrendPointParameterNames.PerformClick()
