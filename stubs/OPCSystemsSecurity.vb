@@ -31,34 +31,17 @@ Namespace OPCSystems
             ErrorString = "Success"
         End Sub
 
-        Private Shared Function NotReached(ByVal NetworkNode As String) As String
-            Return "Network node " & NetworkNode & " not reached"
-        End Function
-
-        ''' <summary>
-        ''' Ends a security call: gives 1 with "Success", 0 with the reason, or -1 for a node not reached,
-        ''' and records it for the system errors (failures always, successes when it changes something).
-        ''' </summary>
-        Private Shared Function Reply(ByVal CallName As String, ByVal Reason As String, ByVal NetworkNode As String, ByRef ResultString As String, ByVal IsChange As Boolean) As Integer
-            Dim reached As Boolean = DataService.Reached(NetworkNode)
-            If Not reached Then Reason = NotReached(NetworkNode)
-            ResultString = If(Reason, "Success")
-            If Reason IsNot Nothing OrElse IsChange Then DataService.Record("OPCSystems", "Security", CallName, Reason IsNot Nothing, CallName & ": " & ResultString)
-            If Not reached Then Return -1
-            Return If(Reason Is Nothing, 1, 0)
-        End Function
-
         ''' <summary>Runs a change that returns Nothing or its reason, on a node that is reached.</summary>
         Private Shared Function Change(ByVal CallName As String, ByVal Action As Func(Of String), ByVal NetworkNode As String, ByRef ResultString As String) As Integer
-            Return Reply(CallName, If(DataService.Reached(NetworkNode), Action(), Nothing), NetworkNode, ResultString, True)
+            Return Check(NetworkNode, "Security", CallName, If(DataService.Reached(NetworkNode), Action(), Nothing), ResultString)
         End Function
 
         Public Function GetSecurityGroupNames(ByVal NetworkNode As String, ByRef ResultString As String) As String()
-            Reply("GetSecurityGroupNames", Nothing, NetworkNode, ResultString, False)
+            Check(NetworkNode, "Security", "GetSecurityGroupNames", Nothing, ResultString)
             Return If(DataService.Reached(NetworkNode), DataService.SecurityGroups.Items.Keys.ToArray(), New String() {})
         End Function
         Public Function GetSecurityUserNames(ByVal NetworkNode As String, ByRef ResultString As String) As String()
-            Reply("GetSecurityUserNames", Nothing, NetworkNode, ResultString, False)
+            Check(NetworkNode, "Security", "GetSecurityUserNames", Nothing, ResultString)
             Return If(DataService.Reached(NetworkNode), DataService.SecurityUsers.Items.Keys.ToArray(), New String() {})
         End Function
         Public Function AddSecurityGroup(ByVal SecurityGroup As String, ByVal NetworkNode As String, ByRef ResultString As String) As Integer
@@ -82,13 +65,13 @@ Namespace OPCSystems
         Public Function GetSecurity_Parameter_Value(ByVal Parameter As String, ByVal SecurityGroup As String, ByVal NetworkNode As String, ByRef ResultString As String) As Object
             Dim reason As String = Nothing
             Dim value As Object = If(DataService.Reached(NetworkNode), DataService.SecurityGroups.Value(Parameter, SecurityGroup, reason), Nothing)
-            Reply("GetSecurity_Parameter_Value", reason, NetworkNode, ResultString, False)
+            Check(NetworkNode, "Security", "GetSecurity_Parameter_Value", reason, ResultString)
             Return value
         End Function
         Public Function GetSecurity_Parameter_Values(ByVal SecurityGroup As String, ByVal NetworkNode As String, ByRef ResultString As String) As Object()
             Dim reason As String = Nothing
             Dim values() As Object = If(DataService.Reached(NetworkNode), DataService.SecurityGroups.Values(SecurityGroup, reason)?.ToArray(), Nothing)
-            Reply("GetSecurity_Parameter_Values", reason, NetworkNode, ResultString, False)
+            Check(NetworkNode, "Security", "GetSecurity_Parameter_Values", reason, ResultString)
             Return values
         End Function
         Public Function SetSecurity_Parameter_Value(ByVal Parameter As String, ByVal Value As Object, ByVal SecurityGroup As String, ByVal NetworkNode As String, ByRef ResultString As String) As Integer
@@ -97,13 +80,13 @@ Namespace OPCSystems
         Public Function GetSecurityUser_Parameter_Value(ByVal Parameter As String, ByVal UserName As String, ByVal NetworkNode As String, ByRef ResultString As String) As Object
             Dim reason As String = Nothing
             Dim value As Object = If(DataService.Reached(NetworkNode), DataService.SecurityUsers.Value(Parameter, UserName, reason), Nothing)
-            Reply("GetSecurityUser_Parameter_Value", reason, NetworkNode, ResultString, False)
+            Check(NetworkNode, "Security", "GetSecurityUser_Parameter_Value", reason, ResultString)
             Return value
         End Function
         Public Function GetSecurityUser_Parameter_Values(ByVal UserName As String, ByVal NetworkNode As String, ByRef ResultString As String) As Object()
             Dim reason As String = Nothing
             Dim values() As Object = If(DataService.Reached(NetworkNode), DataService.SecurityUsers.Values(UserName, reason)?.ToArray(), Nothing)
-            Reply("GetSecurityUser_Parameter_Values", reason, NetworkNode, ResultString, False)
+            Check(NetworkNode, "Security", "GetSecurityUser_Parameter_Values", reason, ResultString)
             Return values
         End Function
         Public Function SetSecurityUser_Parameter_Value(ByVal Parameter As String, ByVal Value As Object, ByVal UserName As String, ByVal NetworkNode As String, ByRef ResultString As String) As Integer

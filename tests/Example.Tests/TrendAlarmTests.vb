@@ -96,7 +96,7 @@ Public Class TrendAlarmTests
                        Assert.True(WaitFor(Function() AlarmList(alarm).Items.Count > 0))
                        alarm.OpcAlarmControl1.AlarmNetworkNodes = {"plant-node"}
                        Assert.True(WaitFor(Function() AlarmList(alarm).Items.Count = 0))
-                       Assert.Equal({"Error Adding Alarm|Network node plant-node not reached"},
+                       Assert.Equal({"Error Adding Alarm|OPC Systems Service not reached on plant-node."},
                                     Dialogs(Sub() alarm.ButtonAddAlarmProgrammatically.PerformClick()))
                    Finally
                        StandIn.DataService.Alarms.Remove("MyCustomAlarmMessageID")
