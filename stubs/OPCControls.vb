@@ -6,12 +6,15 @@ Namespace OPCControls
         Inherits System.Windows.Forms.Button
 
         Public Enum DataTypeTypes
+            Discrete
             DisplayKeypad
             Float
+            [Integer]
             [String]
         End Enum
 
         Public Enum SetDiscreteTypes
+            Toggle
             OnlyIfTrue
             WhileDown
             WhileUp
@@ -52,20 +55,56 @@ Namespace OPCControls
         Public Property TextOPCSystemsFormatBooleanTrue As String = ""
         Public Property TextOPCSystemsFormatFloat As String = ""
         Public Property TextOPCSystems_Tag As String = ""
-        Public Property VisibleOPCSystemsBadQualityVisible As Boolean
+        Public Property VisibleOPCSystemsBadQualityVisible As Boolean = True
         Public Property VisibleOPCSystemsOnTrue As Boolean = True
         Public Property VisibleOPCSystems_Tag As String = ""
+
+        ''' <summary>Follows the tags that its properties name.</summary>
+        Private ReadOnly m_Binding As New TagBinding(Me)
+
+        ''' <summary>With SetValueOPCSystems, a click writes the value of the data type (the keypad asks for it), or toggles a discrete tag.</summary>
+        Protected Overrides Sub OnClick(ByVal e As EventArgs)
+            MyBase.OnClick(e)
+            If Not SetValueOPCSystems Then Return
+            Dim number As Double
+            Select Case SetValueOPCSystemsDataType
+                Case DataTypeTypes.Float : TagBinding.Write(SetValueOPCSystems_Tag, SetValueOPCSystemsFloatValue)
+                Case DataTypeTypes.Integer : TagBinding.Write(SetValueOPCSystems_Tag, SetValueOPCSystemsIntegerValue)
+                Case DataTypeTypes.String : TagBinding.Write(SetValueOPCSystems_Tag, SetValueOPCSystemsStringValue)
+                Case DataTypeTypes.DisplayKeypad
+                    If TagBinding.AskNumber(FindForm(), number) Then TagBinding.Write(SetValueOPCSystems_Tag, number)
+                Case Else
+                    If Not Held() Then TagBinding.Toggle(SetValueOPCSystems_Tag)
+            End Select
+        End Sub
+
+        ''' <summary>WhileDown writes True while the button is held and False when it is let go; WhileUp the other way round.</summary>
+        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            MyBase.OnMouseDown(e)
+            If Held() Then TagBinding.Write(SetValueOPCSystems_Tag, SetValueOPCSystemsDiscreteValue = SetDiscreteTypes.WhileDown)
+        End Sub
+
+        Protected Overrides Sub OnMouseUp(ByVal e As MouseEventArgs)
+            MyBase.OnMouseUp(e)
+            If Held() Then TagBinding.Write(SetValueOPCSystems_Tag, SetValueOPCSystemsDiscreteValue = SetDiscreteTypes.WhileUp)
+        End Sub
+
+        Private Function Held() As Boolean
+            Return SetValueOPCSystems AndAlso SetValueOPCSystemsDataType = DataTypeTypes.Discrete AndAlso
+                (SetValueOPCSystemsDiscreteValue = SetDiscreteTypes.WhileDown OrElse SetValueOPCSystemsDiscreteValue = SetDiscreteTypes.WhileUp)
+        End Function
     End Class
 
     Public Class OPCControlsCheckBox
         Inherits System.Windows.Forms.CheckBox
 
         Public Enum DataTypeTypes
+            DataDiscrete
             DataFloat
         End Enum
 
         Public Property BackColorOPCSystems_Tag As String = ""
-        Public Property CheckedOPCSystemsBadQualityChecked As Boolean
+        Public Property CheckedOPCSystemsBadQualityChecked As Boolean = True
         Public Property CheckedOPCSystemsOnTrue As Boolean = True
         Public Property CheckedOPCSystems_Tag As String = ""
         Public Property EnabledOPCSystemsOnTrue As Boolean = True
@@ -101,6 +140,20 @@ Namespace OPCControls
         Public Property TextShowTimeStampFormat As String = ""
         Public Property VisibleOPCSystemsOnTrue As Boolean = True
         Public Property VisibleOPCSystems_Tag As String = ""
+
+        ''' <summary>Follows the tags that its properties name.</summary>
+        Private ReadOnly m_Binding As New TagBinding(Me)
+
+        ''' <summary>With SetValueOPCSystems, a click writes the checked state (DataFloat: the float value of the state).</summary>
+        Protected Overrides Sub OnClick(ByVal e As EventArgs)
+            MyBase.OnClick(e)
+            If Not SetValueOPCSystems Then Return
+            If SetValueOPCSystemsDataType = DataTypeTypes.DataFloat Then
+                TagBinding.Write(SetValueOPCSystems_Tag, If(Checked, SetValueOPCSystemsFloatValueChecked, SetValueOPCSystemsFloatValueUnChecked))
+            Else
+                TagBinding.Write(SetValueOPCSystems_Tag, Checked)
+            End If
+        End Sub
     End Class
 
     Public Class OPCControlsData
@@ -152,6 +205,9 @@ Namespace OPCControls
         Public Property TextShowTimeStampFormat As String = ""
         Public Property VisibleOPCSystemsOnTrue As Boolean = True
         Public Property VisibleOPCSystems_Tag As String = ""
+
+        ''' <summary>Follows the tags that its properties name.</summary>
+        Private ReadOnly m_Binding As New TagBinding(Me)
     End Class
 
     Public Class OPCControlsHScrollBar
@@ -177,6 +233,15 @@ Namespace OPCControls
         Public Property ValueOPCSystems_Tag As String = ""
         Public Property VisibleOPCSystemsOnTrue As Boolean = True
         Public Property VisibleOPCSystems_Tag As String = ""
+
+        ''' <summary>Follows the tags that its properties name.</summary>
+        Private ReadOnly m_Binding As New TagBinding(Me)
+
+        ''' <summary>With ValueOPCSystemsSetValue the user's move is written to the tag when it ends.</summary>
+        Protected Overrides Sub OnScroll(ByVal e As ScrollEventArgs)
+            MyBase.OnScroll(e)
+            m_Binding.Scrolled(e)
+        End Sub
     End Class
 
     Public Class OPCControlsLabel
@@ -200,11 +265,11 @@ Namespace OPCControls
         Public Property Location_X_OPCSystemsGain As Double = 1
         Public Property Location_X_OPCSystemsOffset As Double
         Public Property Location_X_OPCSystems_Tag As String = ""
-        Public Property Location_Y_OPCSystemsBadQualityPosition As Double
+        Public Property Location_Y_OPCSystemsBadQualityPosition As Integer
         Public Property Location_Y_OPCSystemsGain As Double = 1
         Public Property Location_Y_OPCSystemsOffset As Double
         Public Property Location_Y_OPCSystems_Tag As String = ""
-        Public Property Size_Height_OPCSystemsBadQualityHeight As Double
+        Public Property Size_Height_OPCSystemsBadQualityHeight As Integer
         Public Property Size_Height_OPCSystemsGain As Double = 1
         Public Property Size_Height_OPCSystems_Tag As String = ""
         Public Property Size_Width_OPCSystemsBadQualityWidth As Integer
@@ -218,9 +283,12 @@ Namespace OPCControls
         Public Property TextOPCSystems_Tag As String = ""
         Public Property TextShowTimeStamp As Boolean
         Public Property TextShowTimeStampFormat As String = ""
-        Public Property VisibleOPCSystemsBadQualityVisible As Boolean
+        Public Property VisibleOPCSystemsBadQualityVisible As Boolean = True
         Public Property VisibleOPCSystemsOnTrue As Boolean = True
         Public Property VisibleOPCSystems_Tag As String = ""
+
+        ''' <summary>Follows the tags that its properties name.</summary>
+        Private ReadOnly m_Binding As New TagBinding(Me)
     End Class
 
     Public Class OPCControlsLogin
@@ -288,13 +356,16 @@ Namespace OPCControls
         Public Property Size_Width_OPCSystems_Tag As String = ""
         Public Property VisibleOPCSystemsOnTrue As Boolean = True
         Public Property VisibleOPCSystems_Tag As String = ""
+
+        ''' <summary>Follows the tags that its properties name.</summary>
+        Private ReadOnly m_Binding As New TagBinding(Me)
     End Class
 
     Public Class OPCControlsPictureBox
         Inherits System.Windows.Forms.PictureBox
 
         Public Property BackColorOPCSystems_Tag As String = ""
-        Public Property EnabledOPCSystemsBadQualityEnabled As Boolean
+        Public Property EnabledOPCSystemsBadQualityEnabled As Boolean = True
         Public Property EnabledOPCSystemsOnTrue As Boolean = True
         Public Property EnabledOPCSystems_Tag As String = ""
         Public Property Location_X_OPCSystemsBadQualityPosition As Integer
@@ -311,16 +382,19 @@ Namespace OPCControls
         Public Property Size_Width_OPCSystemsBadQualityWidth As Integer
         Public Property Size_Width_OPCSystemsGain As Double = 1
         Public Property Size_Width_OPCSystems_Tag As String = ""
-        Public Property VisibleOPCSystemsBadQualityVisible As Boolean
+        Public Property VisibleOPCSystemsBadQualityVisible As Boolean = True
         Public Property VisibleOPCSystemsOnTrue As Boolean = True
         Public Property VisibleOPCSystems_Tag As String = ""
+
+        ''' <summary>Follows the tags that its properties name.</summary>
+        Private ReadOnly m_Binding As New TagBinding(Me)
     End Class
 
     Public Class OPCControlsRadioButton
         Inherits System.Windows.Forms.RadioButton
 
         Public Property BackColorOPCSystems_Tag As String = ""
-        Public Property CheckedOPCSystemsBadQualityChecked As Boolean
+        Public Property CheckedOPCSystemsBadQualityChecked As Boolean = True
         Public Property CheckedOPCSystemsOnTrue As Boolean = True
         Public Property CheckedOPCSystems_Tag As String = ""
         Public Property EnabledOPCSystemsOnTrue As Boolean = True
@@ -331,7 +405,7 @@ Namespace OPCControls
         Public Property ImageIndexOPCSystemsBadQualityIndex As Integer
         Public Property ImageIndexOPCSystems_Tag As String = ""
         Public Property SetValueOPCSystems As Boolean
-        Public Property SetValueOPCSystemsDiscreteValueChecked As Boolean
+        Public Property SetValueOPCSystemsDiscreteValueChecked As Boolean = True
         Public Property SetValueOPCSystems_Tag As String = ""
         Public Property TextOPCSystemsBadQualityText As String = ""
         Public Property TextOPCSystemsFormatBooleanFalse As String = ""
@@ -341,6 +415,15 @@ Namespace OPCControls
         Public Property TextShowTimeStampFormat As String = ""
         Public Property VisibleOPCSystemsOnTrue As Boolean = True
         Public Property VisibleOPCSystems_Tag As String = ""
+
+        ''' <summary>Follows the tags that its properties name.</summary>
+        Private ReadOnly m_Binding As New TagBinding(Me)
+
+        ''' <summary>With SetValueOPCSystems, a click that checks the button writes SetValueOPCSystemsDiscreteValueChecked.</summary>
+        Protected Overrides Sub OnClick(ByVal e As EventArgs)
+            MyBase.OnClick(e)
+            If SetValueOPCSystems AndAlso Checked Then TagBinding.Write(SetValueOPCSystems_Tag, SetValueOPCSystemsDiscreteValueChecked)
+        End Sub
     End Class
 
     Public Class OPCControlsStatusBar
@@ -371,6 +454,9 @@ Namespace OPCControls
         Public Property TextShowTimeStampFormat As String = ""
         Public Property VisibleOPCSystemsOnTrue As Boolean = True
         Public Property VisibleOPCSystems_Tag As String = ""
+
+        ''' <summary>Follows the tags that its properties name.</summary>
+        Private ReadOnly m_Binding As New TagBinding(Me)
     End Class
 
     Public Class OPCControlsTextBox
@@ -398,7 +484,7 @@ Namespace OPCControls
         Public Property Size_Width_OPCSystems_Tag As String = ""
         Public Property TagShowTimeStampFormat As String = ""
         Public Property TextOPCSystemsBadQualityText As String = ""
-        Public Property TextOPCSystemsDisableUpdateWithFocus As Boolean
+        Public Property TextOPCSystemsDisableUpdateWithFocus As Boolean = True
         Public Property TextOPCSystemsFormatBooleanFalse As String = ""
         Public Property TextOPCSystemsFormatBooleanTrue As String = ""
         Public Property TextOPCSystemsSendValueOnEnter As Boolean = True
@@ -408,6 +494,42 @@ Namespace OPCControls
         Public Property TextShowTimeStampFormat As String = ""
         Public Property VisibleOPCSystemsOnTrue As Boolean = True
         Public Property VisibleOPCSystems_Tag As String = ""
+
+        ''' <summary>Follows the tags that its properties name.</summary>
+        Private ReadOnly m_Binding As New TagBinding(Me)
+
+        ''' <summary>
+        ''' Enter sends the typed text to the tag, turned into its type: On or 1 and Off or 0 for a boolean,
+        ''' a number (from 0 to 100 with TextOPCSystemsSendValueRangeEnable) for a numeric tag.
+        ''' </summary>
+        Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+            MyBase.OnKeyDown(e)
+            If e.KeyCode <> Keys.Enter OrElse Not TextOPCSystemsSendValueOnEnter OrElse TextOPCSystems_Tag = "" Then Return
+            e.SuppressKeyPress = True
+            Dim value As Object = Text
+            Dim number As Double
+            Dim present As Object = TagBinding.Read(TextOPCSystems_Tag).Value
+            If TypeOf present Is Boolean Then
+                Select Case Text.Trim().ToLowerInvariant()
+                    Case "on", "1" : value = True
+                    Case "off", "0" : value = False
+                    Case Else
+                        MessageBox.Show("Enter On or 1, or Off or 0.", "Invalid Value", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Return
+                End Select
+            ElseIf TypeOf present Is Double OrElse TypeOf present Is Integer Then
+                If Not Double.TryParse(Text, number) Then
+                    MessageBox.Show("Enter a number.", "Invalid Value", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Return
+                End If
+                If TextOPCSystemsSendValueRangeEnable AndAlso (number < 0 OrElse number > 100) Then
+                    MessageBox.Show("Enter a value from 0 to 100.", "Value Out of Range", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Return
+                End If
+                value = number
+            End If
+            If TagBinding.Write(TextOPCSystems_Tag, value) Then m_Binding.Refresh(True)
+        End Sub
     End Class
 
     Public Class OPCControlsTrackBar
@@ -431,11 +553,39 @@ Namespace OPCControls
         Public Property Size_Width_OPCSystemsGain As Double = 1
         Public Property Size_Width_OPCSystems_Tag As String = ""
         Public Property ValueOPCSystemsContinuousWrite As Boolean
-        Public Property ValueOPCSystemsDisableUpdateWithFocus As Boolean
+        Public Property ValueOPCSystemsDisableUpdateWithFocus As Boolean = True
         Public Property ValueOPCSystemsSetValue As Boolean
         Public Property ValueOPCSystems_Tag As String = ""
         Public Property VisibleOPCSystemsOnTrue As Boolean = True
         Public Property VisibleOPCSystems_Tag As String = ""
+
+        ''' <summary>Follows the tags that its properties name.</summary>
+        Private ReadOnly m_Binding As New TagBinding(Me)
+
+        ''' <summary>With ValueOPCSystemsSetValue the user's change is written: at once with ValueOPCSystemsContinuousWrite, else when the move ends.</summary>
+        Private Sub ValueChangedByUser(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ValueChanged
+            If m_Binding.Updating OrElse Not ValueOPCSystemsSetValue Then Return
+            If ValueOPCSystemsContinuousWrite Then
+                TagBinding.Write(ValueOPCSystems_Tag, Value)
+            Else
+                m_Binding.Moving = True
+            End If
+        End Sub
+
+        Protected Overrides Sub OnMouseUp(ByVal e As MouseEventArgs)
+            MyBase.OnMouseUp(e)
+            EndMove()
+        End Sub
+
+        Protected Overrides Sub OnKeyUp(ByVal e As KeyEventArgs)
+            MyBase.OnKeyUp(e)
+            EndMove()
+        End Sub
+
+        Private Sub EndMove()
+            If m_Binding.Moving Then TagBinding.Write(ValueOPCSystems_Tag, Value)
+            m_Binding.Moving = False
+        End Sub
     End Class
 
     Public Class OPCControlsVScrollBar
@@ -461,6 +611,15 @@ Namespace OPCControls
         Public Property ValueOPCSystems_Tag As String = ""
         Public Property VisibleOPCSystemsOnTrue As Boolean = True
         Public Property VisibleOPCSystems_Tag As String = ""
+
+        ''' <summary>Follows the tags that its properties name.</summary>
+        Private ReadOnly m_Binding As New TagBinding(Me)
+
+        ''' <summary>With ValueOPCSystemsSetValue the user's move is written to the tag when it ends.</summary>
+        Protected Overrides Sub OnScroll(ByVal e As ScrollEventArgs)
+            MyBase.OnScroll(e)
+            m_Binding.Scrolled(e)
+        End Sub
     End Class
 
 End Namespace
