@@ -106,12 +106,15 @@ Namespace OPCControls
             Apply(Target, If(v.Quality, Good(v), Prop(Family & "OPCSystemsBadQuality" & BadQuality)))
         End Sub
 
-        ''' <summary>Sets the property; Nothing, an empty text or Color.Empty give back the control's own value.</summary>
+        ''' <summary>Sets the property; Nothing, an empty text or Color.Empty give back the control's own value; an image index stays within the image list.</summary>
         Private Sub Apply(ByVal Name As String, ByVal Value As Object)
             Dim p = m_Control.GetType().GetProperty(Name)
             Dim present As Object = p.GetValue(m_Control, Nothing)
             If Not m_Own.ContainsKey(Name) Then m_Own(Name) = present
             If Value Is Nothing OrElse Value.Equals("") OrElse Value.Equals(Color.Empty) Then Value = m_Own(Name)
+            ' An index past the image list would break the control's painting.
+            Dim images = TryCast(Prop("ImageList"), ImageList)
+            If Name = "ImageIndex" AndAlso images IsNot Nothing Then Value = Math.Min(CInt(Value), images.Images.Count - 1)
             If Not Value.Equals(present) Then p.SetValue(m_Control, Value, Nothing)
         End Sub
 

@@ -83,6 +83,10 @@ Public Class ControlsTests
                                                Not labels.OpcControlsLabelVisibleOff.Visible AndAlso Not labels.OpcControlsLabel1.Enabled))
                        Assert.True(labels.OpcControlsLabelVisibleOn.Visible)
                        Assert.True(labels.OpcControlsLabelEnabledOn.Enabled)
+                       ' The pump image labels' image lists are missing art: the window must still paint them.
+                       labels.Refresh()
+                       WaitFor(Function() False, 300)
+                       Assert.False(labels.IsDisposed)
                    Finally
                        SetTag("Pump.Value", False)
                    End Try
