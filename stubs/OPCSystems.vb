@@ -8,14 +8,6 @@ Namespace OPCSystems
     Partial Public Class OPCSystemsComponent
         Inherits System.ComponentModel.Component
 
-        Public Sub New()
-        End Sub
-
-        Public Sub New(ByVal container As System.ComponentModel.IContainer)
-            container.Add(Me)
-        End Sub
-
-
         Private Const Library As String = "OPCSystems"
 
         Private Shared Function NotReached(ByVal NetworkNode As String) As String
