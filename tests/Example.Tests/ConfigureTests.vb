@@ -2,15 +2,6 @@ Imports StandIn
 
 ''' <summary>The configure windows for groups, trend points, OPC, options and system errors, on the stand-in's configuration.</summary>
 Public Class ConfigureTests
-    Private Shared Function Texts(ByVal items As IList) As String()
-        Return items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray()
-    End Function
-
-    Private Shared Function Open(Of T As Form)(ByVal main As FormMain, ByVal item As ToolStripMenuItem) As T
-        item.PerformClick()
-        Return main.MdiChildren.OfType(Of T).Single()
-    End Function
-
     <Fact>
     Public Sub GroupsListAddRenameRemoveAndAlarmGroups()
         UI.Run(Sub()

@@ -8,18 +8,9 @@ Imports StandIn
 ''' </summary>
 Public Class ControlsTests
 
-    Private Shared Function Open(Of T As Form)(ByVal main As FormMain, ByVal item As ToolStripMenuItem) As T
-        item.PerformClick()
-        Return main.MdiChildren.OfType(Of T)().Single()
-    End Function
-
     Private Shared Sub SetTag(ByVal name As String, ByVal value As Object)
         Assert.True(DataService.Write("", name, value))
     End Sub
-
-    Private Shared Function TagValue(ByVal name As String) As Object
-        Return DataService.Read("", name).Value
-    End Function
 
     ''' <summary>Calls a control's protected input handler, as a mouse or key does.</summary>
     Private Shared Sub Raise(ByVal control As Control, ByVal handler As String, ByVal e As EventArgs)

@@ -1,15 +1,6 @@
 Imports StandIn
 
 Public Class DataTests
-    Private Shared Function Open(Of T As Form)(ByVal main As FormMain, ByVal item As ToolStripMenuItem) As T
-        item.PerformClick()
-        Return main.MdiChildren.OfType(Of T).Single()
-    End Function
-
-    Private Shared Function Value(ByVal TagName As String) As Object
-        Return DataService.Read("", TagName).Value
-    End Function
-
     <Fact>
     Public Sub ReadValuesStreamsAddedTagsAndReadsThemSynchronously()
         UI.Run(Sub()
@@ -39,27 +30,27 @@ Public Class DataTests
                    Dim main = StartMain()
                    Dim form = Open(Of FormWriteValues)(main, main.ToolStripMenuItemWriteValues)
                    form.ButtonTurnPumpOn.PerformClick()
-                   Assert.Equal(True, Value("Pump.Value"))
+                   Assert.Equal(True, TagValue("Pump.Value"))
                    form.ButtonTurnPumpOff.PerformClick()
-                   Assert.Equal(False, Value("Pump.Value"))
+                   Assert.Equal(False, TagValue("Pump.Value"))
 
                    form.TextBoxValue.Text = "42.5"
                    form.ButtonWriteValue.PerformClick()
-                   Assert.Equal(42.5, Value("Write OPC Output.Value"))
+                   Assert.Equal(42.5, TagValue("Write OPC Output.Value"))
                    form.TextBoxValue.Text = "forty"
                    Assert.Equal({"Change Value|Value is not a Number"}, Dialogs(Sub() form.ButtonWriteValue.PerformClick()))
-                   Assert.Equal(42.5, Value("Write OPC Output.Value"))
+                   Assert.Equal(42.5, TagValue("Write OPC Output.Value"))
 
                    Dim expect = Function(caption As String, written As String) caption & "|" & String.Join("", {"Pump.Value", "Write OPC Output.Value", "Write String.Value"}.Select(Function(t) written & t & " = Success" & Environment.NewLine))
                    Assert.Equal({expect("Sync Write Results", "")}, Dialogs(Sub() form.ButtonSyncWriteTags.PerformClick()))
-                   Assert.Equal("Sync Write To String", Value("Write String.Value"))
+                   Assert.Equal("Sync Write To String", TagValue("Write String.Value"))
                    Assert.Equal({expect("Sync Write with Confirmations Results", "")}, Dialogs(Sub() form.ButtonSyncWriteTagsWithConfirmation.PerformClick()))
-                   Assert.Equal(100.0, Value("Write OPC Output.Value"))
+                   Assert.Equal(100.0, TagValue("Write OPC Output.Value"))
                    Assert.Equal({expect("WriteOPCItems Results", "OPCSystems.NET\Local.")}, Dialogs(Sub() form.ButtonWriteOPCItems.PerformClick()))
-                   Assert.Equal(True, Value("Pump.Value"))
+                   Assert.Equal(True, TagValue("Pump.Value"))
                    DataService.Write("", "Write String.Value", "")
                    Assert.Single(Dialogs(Sub() form.ButtonWriteOPCItemsWithoutResults.PerformClick()), "Values written|Values transfered to service, no result will be returned to keep call non blocking")
-                   Assert.Equal("Write OPC Items", Value("Write String.Value"))
+                   Assert.Equal("Write OPC Items", TagValue("Write String.Value"))
                    DataService.Write("", "Pump.Value", False)
                End Sub)
     End Sub
@@ -70,26 +61,18 @@ Public Class DataTests
                    Dim main = StartMain()
                    Dim options = Open(Of FormConfigureOptions)(main, main.ToolStripMenuItemConfigureOptions)
                    Dim read = Open(Of FormReadValues)(main, main.ToolStripMenuItemReadValues)
-                   Dim answer = Sub(node As String, button As String)
-                                    Dialogs(Sub() main.ToolStripMenuItemNetworkNode.PerformClick(),
-                                            Sub(f)
-                                                Dim dialog = CType(f, FormNetworkNode)
-                                                dialog.TextBoxNetworkNode.Text = node
-                                                If button = "OK" Then dialog.OK.PerformClick() Else dialog.Cancel.PerformClick()
-                                            End Sub)
-                                End Sub
                    Try
-                       answer("far-node", "Cancel")
+                       SetNode(main, "far-node", False)
                        Assert.Equal("", ModuleNetworkNode.NetworkNode)
                        Assert.DoesNotContain("Bad Quality", Dialogs(Sub() read.ButtonSyncRead.PerformClick()).Single())
 
-                       answer("far-node", "OK")
+                       SetNode(main, "far-node")
                        Assert.StartsWith("OPC Systems.NET Example Connected to far-node", main.Text)
                        Assert.Equal("far-node", options.TextBoxNetworkNode.Text)
                        Assert.Equal(String.Join(Environment.NewLine, {"Sync Read Results|Ramp.Value = Bad Quality", "Sine.Value = Bad Quality", "Random.Value = Bad Quality", ""}),
                                     Dialogs(Sub() read.ButtonSyncRead.PerformClick()).Single())
                    Finally
-                       answer("localhost", "OK")
+                       SetNode(main, "localhost")
                        ModuleNetworkNode.SetNetworkNode("")
                    End Try
                    Assert.DoesNotContain("Bad Quality", Dialogs(Sub() read.ButtonSyncRead.PerformClick()).Single())
@@ -105,7 +88,7 @@ Public Class DataTests
                    Assert.Equal({2, 2}, data.SyncWriteTags(tags, values))
                    Assert.Equal({3, 3}, data.SyncWriteTagsWithConfirmation(tags, values, 100, 0.0001))
                    Assert.Equal({3, 3}, data.WriteOPCItems("", tags, values, 100))
-                   Assert.Equal(False, Value("Pump.Value"))
+                   Assert.Equal(False, TagValue("Pump.Value"))
                End Sub)
     End Sub
 End Class

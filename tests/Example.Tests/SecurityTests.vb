@@ -2,12 +2,7 @@ Imports System.IO
 
 Public Class SecurityTests
     Private Shared Function OpenSecurity(ByVal main As FormMain) As FormConfigureSecurity
-        main.ToolStripMenuItemSecurity.PerformClick()
-        Return main.MdiChildren.OfType(Of FormConfigureSecurity).Single()
-    End Function
-
-    Private Shared Function Items(ByVal box As ComboBox) As String()
-        Return box.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray()
+        Return Open(Of FormConfigureSecurity)(main, main.ToolStripMenuItemSecurity)
     End Function
 
     ''' <summary>Clicks Log In and answers the log-in dialog with the user and password.</summary>
@@ -90,13 +85,13 @@ Public Class SecurityTests
                        f.ButtonRemoveSecurityGroup.PerformClick()
                        Assert.Equal("Group successfully removed.", f.LabelRemoveSecurityGroupResult.Text)
                        f.ButtonGetSecurityGroupNames.PerformClick()
-                       Assert.DoesNotContain("job39group", Items(f.ComboBoxGetSecurityGroupNames))
+                       Assert.DoesNotContain("job39group", Texts(f.ComboBoxGetSecurityGroupNames.Items))
 
                        Assert.Empty(Dialogs(Sub() f.ButtonLoadSecurityConfiguration.PerformClick()))
                        f.ButtonGetSecurity_Parameter_Values.PerformClick()
-                       Assert.Equal({"job39group", "Operators", "False"}, Items(f.ComboBoxGetSecurity_Parameter_Values))
+                       Assert.Equal({"job39group", "Operators", "False"}, Texts(f.ComboBoxGetSecurity_Parameter_Values.Items))
                        f.ButtonGetSecurityUser_Parameter_Values.PerformClick()
-                       Assert.Equal({"job39user", "", "job39group"}, Items(f.ComboBoxGetSecurityUser_Parameter_Values))
+                       Assert.Equal({"job39user", "", "job39group"}, Texts(f.ComboBoxGetSecurityUser_Parameter_Values.Items))
                        f.ButtonRemoveSecurityUser.PerformClick()
                        Assert.Equal("User successfully removed.", f.LabelRemoveSecurityUserResult.Text)
                        f.ButtonRemoveSecurityGroup.PerformClick()

@@ -1,16 +1,6 @@
 Imports OPCTrendControl
 
 Public Class TrendAlarmTests
-    ''' <summary>Picks a node through the Network Node menu and its dialog.</summary>
-    Private Shared Sub SetNode(ByVal main As FormMain, ByVal node As String)
-        Dialogs(Sub() main.ToolStripMenuItemNetworkNode.PerformClick(),
-                Sub(f)
-                    Dim dialog = CType(f, FormNetworkNode)
-                    dialog.TextBoxNetworkNode.Text = node
-                    dialog.OK.PerformClick()
-                End Sub)
-    End Sub
-
     Private Shared Function AlarmList(ByVal alarm As FormAlarm) As ListView
         Return alarm.OpcAlarmControl1.Controls.OfType(Of ListView).Single()
     End Function

@@ -80,6 +80,30 @@ Public Module UI
         Return seen
     End Function
 
+    ''' <summary>Opens a window from its menu item and gives the one window of its type.</summary>
+    Public Function Open(Of T As Form)(ByVal main As FormMain, ByVal item As ToolStripMenuItem) As T
+        item.PerformClick()
+        Return main.MdiChildren.OfType(Of T)().Single()
+    End Function
+
+    ''' <summary>Types a node into the Network Node menu's dialog and presses OK, or Cancel.</summary>
+    Public Sub SetNode(ByVal main As FormMain, ByVal node As String, Optional ByVal ok As Boolean = True)
+        Dialogs(Sub() main.ToolStripMenuItemNetworkNode.PerformClick(),
+                Sub(f)
+                    Dim dialog = CType(f, FormNetworkNode)
+                    dialog.TextBoxNetworkNode.Text = node
+                    If ok Then dialog.OK.PerformClick() Else dialog.Cancel.PerformClick()
+                End Sub)
+    End Sub
+
+    Public Function Texts(ByVal items As IList) As String()
+        Return items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray()
+    End Function
+
+    Public Function TagValue(ByVal name As String) As Object
+        Return StandIn.DataService.Read("", name).Value
+    End Function
+
     ''' <summary>Starts the program's main window as My.Application does.</summary>
     Public Function StartMain() As FormMain
         Dim main As New FormMain
