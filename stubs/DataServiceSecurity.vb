@@ -151,6 +151,8 @@ Namespace StandIn
 
     ''' <summary>The log-in of one stand-in library or control, checked against the service's security users.</summary>
     Public Class Login
+        Inherits System.ComponentModel.Component
+
         Private m_UserName As String = ""
 
         Public Function LogIn(ByVal UserName As String, ByVal Password As String) As String

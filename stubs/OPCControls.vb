@@ -292,7 +292,7 @@ Namespace OPCControls
     End Class
 
     Public Class OPCControlsLogin
-        Inherits System.ComponentModel.Component
+        Inherits StandIn.Login
 
         Public Sub New()
         End Sub
@@ -300,19 +300,6 @@ Namespace OPCControls
         Public Sub New(ByVal container As System.ComponentModel.IContainer)
             container.Add(Me)
         End Sub
-
-
-        Private ReadOnly m_Login As New StandIn.Login
-
-        Public Function LogIn(ByVal UserName As String, ByVal Password As String) As String
-            Return m_Login.LogIn(UserName, Password)
-        End Function
-        Public Sub LogOff()
-            m_Login.LogOff()
-        End Sub
-        Public Function CurrentUser() As String
-            Return m_Login.CurrentUser
-        End Function
     End Class
 
     Public Class OPCControlsNetworkNodes

@@ -3,23 +3,13 @@
 Namespace OPCGauge
 
     Public Class OPCGaugeLogin
-        Inherits System.ComponentModel.Component
+        Inherits StandIn.Login
 
         Public Sub New()
         End Sub
 
         Public Sub New(ByVal container As System.ComponentModel.IContainer)
             container.Add(Me)
-        End Sub
-
-
-        Private ReadOnly m_Login As New StandIn.Login
-
-        Public Function LogIn(ByVal UserName As String, ByVal Password As String) As String
-            Return m_Login.LogIn(UserName, Password)
-        End Function
-        Public Sub LogOff()
-            m_Login.LogOff()
         End Sub
     End Class
 
