@@ -12,10 +12,12 @@ Namespace StandIn
         Public TimeStamp As Date
     End Class
 
-    ''' <summary>A tag: its data type, its simulation (Ramp, Sine, Random or none) and its parameters.</summary>
+    ''' <summary>A tag: its data type, its simulation (Ramp, Sine, Random or none) with the range it spans, and its parameters.</summary>
     Public Class Tag
         Public DataType As String
         Public Simulation As String = ""
+        Public Minimum As Double
+        Public Maximum As Double
         Public ReadOnly Parameters As New Dictionary(Of String, TagValue)(StringComparer.OrdinalIgnoreCase)
     End Class
 
@@ -45,7 +47,9 @@ Namespace StandIn
                     Dim fields() As String = reader.ReadLine().Split(","c)
                     Dim tag As Tag = AddTag(fields(0), fields(1))
                     tag.Simulation = fields(2)
-                    For i As Integer = 3 To fields.Length - 1
+                    tag.Minimum = Val(fields(3))
+                    tag.Maximum = Val(fields(4))
+                    For i As Integer = 5 To fields.Length - 1
                         If fields(i) <> "" Then tag.Parameters(header(i)) = Good(Double.Parse(fields(i), Globalization.CultureInfo.InvariantCulture), Date.Now)
                     Next
                 Loop
@@ -113,19 +117,20 @@ Namespace StandIn
                 Return Good(AlarmStatus(tag, parameter.Substring("AlarmStatus".Length)), Date.Now)
             End If
             If parameter.Equals("Value", StringComparison.OrdinalIgnoreCase) AndAlso tag.Simulation <> "" Then
-                Return Simulate(tag.Simulation)
+                Return Simulate(tag)
             End If
             Return tag.Parameters(parameter)
         End Function
 
-        ''' <summary>A ramp from 0 to 100 over 100 seconds, a sine from -1 to 1 over a minute, a random number from 0 to 100 each second.</summary>
-        Private Shared Function Simulate(ByVal Simulation As String) As TagValue
+        ''' <summary>Within the tag's range: a ramp over 100 seconds, a sine over a minute, a random number each second.</summary>
+        Private Shared Function Simulate(ByVal Tag As Tag) As TagValue
             Dim now As Date = Date.Now
             Dim seconds As Double = now.TimeOfDay.TotalSeconds
-            Select Case Simulation
-                Case "Ramp" : Return Good(seconds Mod 100, now)
-                Case "Sine" : Return Good(Math.Sin(2 * Math.PI * seconds / 60), now)
-                Case Else : Return Good(New Random(CInt(Math.Floor(seconds))).NextDouble() * 100, now.Date.AddSeconds(Math.Floor(seconds)))
+            Dim span As Double = Tag.Maximum - Tag.Minimum
+            Select Case Tag.Simulation
+                Case "Ramp" : Return Good(Tag.Minimum + span * (seconds Mod 100) / 100, now)
+                Case "Sine" : Return Good(Tag.Minimum + span * (1 + Math.Sin(2 * Math.PI * seconds / 60)) / 2, now)
+                Case Else : Return Good(Tag.Minimum + span * New Random(CInt(Math.Floor(seconds))).NextDouble(), now.Date.AddSeconds(Math.Floor(seconds)))
             End Select
         End Function
 
@@ -133,7 +138,7 @@ Namespace StandIn
         Private Shared Function AlarmStatus(ByVal Tag As Tag, ByVal Level As String) As Boolean
             Dim limit As TagValue = Nothing
             If Not Tag.Parameters.TryGetValue(Level & "AlarmLimit", limit) Then Return False
-            Dim value As Double = CDbl(If(Tag.Simulation <> "", Simulate(Tag.Simulation).Value, Tag.Parameters("Value").Value))
+            Dim value As Double = CDbl(If(Tag.Simulation <> "", Simulate(Tag).Value, Tag.Parameters("Value").Value))
             If Level.StartsWith("High", StringComparison.OrdinalIgnoreCase) Then Return value >= CDbl(limit.Value)
             Return value <= CDbl(limit.Value)
         End Function

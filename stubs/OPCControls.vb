@@ -20,7 +20,8 @@ Namespace OPCControls
             WhileUp
         End Enum
 
-        Public Property BackColorOPCSystemsFalse As System.Drawing.Color
+        Public Property BackColorOPCSystemsFalse As System.Drawing.Color = System.Drawing.Color.Red
+        Public Property BackColorOPCSystemsTrue As System.Drawing.Color = System.Drawing.Color.Green
         Public Property BackColorOPCSystems_Tag As String = ""
         Public Property EnabledOPCSystemsOnTrue As Boolean = True
         Public Property EnabledOPCSystems_Tag As String = ""
@@ -103,6 +104,8 @@ Namespace OPCControls
             DataFloat
         End Enum
 
+        Public Property BackColorOPCSystemsFalse As System.Drawing.Color = System.Drawing.Color.Red
+        Public Property BackColorOPCSystemsTrue As System.Drawing.Color = System.Drawing.Color.Green
         Public Property BackColorOPCSystems_Tag As String = ""
         Public Property CheckedOPCSystemsBadQualityChecked As Boolean = True
         Public Property CheckedOPCSystemsOnTrue As Boolean = True
@@ -177,6 +180,8 @@ Namespace OPCControls
     Public Class OPCControlsGroupBox
         Inherits System.Windows.Forms.GroupBox
 
+        Public Property BackColorOPCSystemsFalse As System.Drawing.Color = System.Drawing.Color.Red
+        Public Property BackColorOPCSystemsTrue As System.Drawing.Color = System.Drawing.Color.Green
         Public Property BackColorOPCSystems_Tag As String = ""
         Public Property EnabledOPCSystemsOnTrue As Boolean = True
         Public Property EnabledOPCSystems_Tag As String = ""
@@ -248,8 +253,8 @@ Namespace OPCControls
         Inherits System.Windows.Forms.Label
 
         Public Property BackColorOPCSystemsBadQualityColor As System.Drawing.Color
-        Public Property BackColorOPCSystemsFalse As System.Drawing.Color
-        Public Property BackColorOPCSystemsTrue As System.Drawing.Color
+        Public Property BackColorOPCSystemsFalse As System.Drawing.Color = System.Drawing.Color.Red
+        Public Property BackColorOPCSystemsTrue As System.Drawing.Color = System.Drawing.Color.Green
         Public Property BackColorOPCSystems_Tag As String = ""
         Public Property BackColorV02OPCSystemsTrue As System.Drawing.Color
         Public Property BackColorV02OPCSystems_Tag As String = ""
@@ -323,6 +328,8 @@ Namespace OPCControls
     Public Class OPCControlsPanel
         Inherits System.Windows.Forms.Panel
 
+        Public Property BackColorOPCSystemsFalse As System.Drawing.Color = System.Drawing.Color.Red
+        Public Property BackColorOPCSystemsTrue As System.Drawing.Color = System.Drawing.Color.Green
         Public Property BackColorOPCSystems_Tag As String = ""
         Public Property EnabledOPCSystemsOnTrue As Boolean = True
         Public Property EnabledOPCSystems_Tag As String = ""
@@ -353,6 +360,8 @@ Namespace OPCControls
     Public Class OPCControlsPictureBox
         Inherits System.Windows.Forms.PictureBox
 
+        Public Property BackColorOPCSystemsFalse As System.Drawing.Color = System.Drawing.Color.Red
+        Public Property BackColorOPCSystemsTrue As System.Drawing.Color = System.Drawing.Color.Green
         Public Property BackColorOPCSystems_Tag As String = ""
         Public Property EnabledOPCSystemsBadQualityEnabled As Boolean = True
         Public Property EnabledOPCSystemsOnTrue As Boolean = True
@@ -382,6 +391,8 @@ Namespace OPCControls
     Public Class OPCControlsRadioButton
         Inherits System.Windows.Forms.RadioButton
 
+        Public Property BackColorOPCSystemsFalse As System.Drawing.Color = System.Drawing.Color.Red
+        Public Property BackColorOPCSystemsTrue As System.Drawing.Color = System.Drawing.Color.Green
         Public Property BackColorOPCSystems_Tag As String = ""
         Public Property CheckedOPCSystemsBadQualityChecked As Boolean = True
         Public Property CheckedOPCSystemsOnTrue As Boolean = True
@@ -451,6 +462,8 @@ Namespace OPCControls
     Public Class OPCControlsTextBox
         Inherits System.Windows.Forms.TextBox
 
+        Public Property BackColorOPCSystemsFalse As System.Drawing.Color = System.Drawing.Color.Red
+        Public Property BackColorOPCSystemsTrue As System.Drawing.Color = System.Drawing.Color.Green
         Public Property BackColorOPCSystems_Tag As String = ""
         Public Property EnabledOPCSystemsOnTrue As Boolean = True
         Public Property EnabledOPCSystems_Tag As String = ""
@@ -524,6 +537,8 @@ Namespace OPCControls
     Public Class OPCControlsTrackBar
         Inherits System.Windows.Forms.TrackBar
 
+        Public Property BackColorOPCSystemsFalse As System.Drawing.Color = System.Drawing.Color.Red
+        Public Property BackColorOPCSystemsTrue As System.Drawing.Color = System.Drawing.Color.Green
         Public Property BackColorOPCSystems_Tag As String = ""
         Public Property EnabledOPCSystemsOnTrue As Boolean = True
         Public Property EnabledOPCSystems_Tag As String = ""

@@ -17,6 +17,8 @@ Namespace OPCControls
         Friend Updating As Boolean
         ''' <summary>True while the user moves the control's value: it is then not refreshed.</summary>
         Friend Moving As Boolean
+        ''' <summary>True once a tag read in this refresh had bad quality.</summary>
+        Private m_BadQuality As Boolean
 
         Friend Sub New(ByVal Control As Control)
             m_Control = Control
@@ -65,13 +67,13 @@ Namespace OPCControls
         Friend Sub Refresh(Optional ByVal Force As Boolean = False)
             Dim focused As Boolean = Not Force AndAlso m_Control.Focused
             Updating = True
+            m_BadQuality = False
             Try
                 If Not (focused AndAlso Truth(Prop("TextOPCSystemsDisableUpdateWithFocus"))) Then
                     Follow("Text", "Text", "Text", AddressOf TextOf)
                 End If
                 Follow("ForeColor", "ForeColor", "Color", Function(v) Prop(If(Truth(v.Value), "ForeColorOPCSystemsTrue", "ForeColorOPCSystemsFalse")))
                 Follow("BackColor", "BackColor", "Color", AddressOf BackColorOf)
-                Follow("Visible", "Visible", "Visible", Function(v) Truth(v.Value) = CBool(Prop("VisibleOPCSystemsOnTrue")))
                 Follow("Enabled", "Enabled", "Enabled", Function(v) Truth(v.Value) = CBool(Prop("EnabledOPCSystemsOnTrue")))
                 Follow("Checked", "Checked", "Checked", Function(v) Truth(v.Value) = CBool(Prop("CheckedOPCSystemsOnTrue")))
                 Follow("ImageIndex", "ImageIndex", "Index", Function(v) Math.Max(0, CInt(Number(v.Value) * Gain("ImageIndex"))))
@@ -81,6 +83,14 @@ Namespace OPCControls
                 Follow("Size_Height_", "Height", "Height", Function(v) Math.Max(0, CInt(Number(v.Value) * Gain("Size_Height_") + Offset("Size_Height_"))))
                 If Not Moving AndAlso Not (focused AndAlso Truth(Prop("ValueOPCSystemsDisableUpdateWithFocus"))) Then
                     Follow("Value", "Value", "Value", Function(v) Math.Min(CInt(Prop("Maximum")), Math.Max(CInt(Prop("Minimum")), CInt(Number(v.Value)))))
+                End If
+                ' Bad quality of any tag gives VisibleOPCSystemsBadQualityVisible; good quality the Visible tag's or the control's own visibility.
+                If m_BadQuality AndAlso Prop("VisibleOPCSystemsBadQualityVisible") IsNot Nothing Then
+                    Apply("Visible", Prop("VisibleOPCSystemsBadQualityVisible"))
+                ElseIf Not String.IsNullOrEmpty(CStr(Prop("VisibleOPCSystems_Tag"))) Then
+                    Follow("Visible", "Visible", "Visible", Function(v) Truth(v.Value) = CBool(Prop("VisibleOPCSystemsOnTrue")))
+                ElseIf m_Own.ContainsKey("Visible") Then
+                    Apply("Visible", Nothing)
                 End If
             Finally
                 Updating = False
@@ -103,6 +113,7 @@ Namespace OPCControls
             Dim tagName As String = CStr(Prop(Family & "OPCSystems_Tag"))
             If String.IsNullOrEmpty(tagName) Then Return
             Dim v = Read(tagName)
+            m_BadQuality = m_BadQuality OrElse Not v.Quality
             Apply(Target, If(v.Quality, Good(v), Prop(Family & "OPCSystemsBadQuality" & BadQuality)))
         End Sub
 

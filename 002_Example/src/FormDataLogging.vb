@@ -225,7 +225,7 @@ Public Class FormDataLogging
     End Sub
 
 
-    Private Sub CheckBoxLogToDB_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBoxLogToDB.CheckedChanged
+    Private Sub CheckBoxLogToDB_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBoxLogToDB.CheckedChanged, CheckBoxUseWindowsAuthentication.CheckedChanged
         ComboBoxProvider.Enabled = CheckBoxLogToDB.Checked
         ' SelectedItem is Nothing until Load picks a provider, so the server box stays disabled.
         If ComboBoxProvider.SelectedItem Is Nothing Then

@@ -182,7 +182,7 @@ Public Class ConfigureTests
                    DataService.AddTag("Job41 Unsaved", "String")
                    Assert.Empty(Dialogs(Sub() form.ButtonLoadOptions.PerformClick()))
                    Assert.Contains("Job41 Saved", DataService.Groups)
-                   Assert.Equal(80.0, DataService.Tags("Tanks.Tank 1.Level").Parameters("HighAlarmLimit").Value)
+                   Assert.Equal(12.0, DataService.Tags("Tanks.Tank 1.Level").Parameters("HighAlarmLimit").Value)
                    Assert.False(DataService.Tags.ContainsKey("Job41 Unsaved"))
                    DataService.Groups.Remove("Job41 Saved")
                    form.TextBoxNetworkNode.Text = "unreached-node"

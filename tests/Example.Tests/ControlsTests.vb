@@ -17,6 +17,13 @@ Public Class ControlsTests
         control.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(control, {e})
     End Sub
 
+    ''' <summary>Each control lies wholly within the window.</summary>
+    Private Shared Sub AssertWithin(ByVal window As Form, ByVal ParamArray controls() As Control)
+        For Each c In controls
+            Assert.True(window.ClientRectangle.Contains(c.Bounds), c.Name & " at " & c.Bounds.ToString())
+        Next
+    End Sub
+
     Private Shared Sub Type(ByVal box As TextBox, ByVal text As String)
         box.Text = text
         Raise(box, "OnKeyDown", New KeyEventArgs(Keys.Enter))
@@ -34,9 +41,9 @@ Public Class ControlsTests
                        SetTag("Tanks.Tank 1.Level.Value", 8)
                        Assert.True(WaitFor(Function() tanks.OpcControlsButtonPump.ImageIndex = 1 AndAlso level.Text = "8.000 Ft" AndAlso level.Top = 137))
                        Assert.Equal(Color.Black, level.BackColor)
-                       SetTag("Tanks.Tank 1.Level.Value", 85)
+                       SetTag("Tanks.Tank 1.Level.Value", 13)
                        Assert.True(WaitFor(Function() level.BackColor = Color.DarkRed))
-                       SetTag("Tanks.Tank 1.Level.Value", 95)
+                       SetTag("Tanks.Tank 1.Level.Value", 14)
                        Assert.True(WaitFor(Function() level.BackColor = Color.Red))
                    Finally
                        SetTag("Tanks.Pump.Value", False)
@@ -64,13 +71,14 @@ Public Class ControlsTests
     End Sub
 
     <Fact>
-    Public Sub LabelsFollowThePump()
+    Public Sub LabelsFollowThePumpRamp2AndSine2()
         UI.Run(Sub()
                    Dim main = StartMain()
                    Dim labels = Open(Of FormLabels)(main, main.ToolStripMenuItemLabels)
                    Try
                        SetTag("Pump.Value", True)
                        Assert.True(WaitFor(Function() labels.OpcControlsLabelPump.Text = "Pump On" AndAlso labels.OpcControlsLabelForeColor.ForeColor = Color.Lime AndAlso
+                                               labels.OpcControlsLabelBackColor.BackColor = Color.Green AndAlso
                                                Not labels.OpcControlsLabelVisibleOff.Visible AndAlso Not labels.OpcControlsLabel1.Enabled))
                        Assert.True(labels.OpcControlsLabelVisibleOn.Visible)
                        Assert.True(labels.OpcControlsLabelEnabledOn.Enabled)
@@ -78,6 +86,12 @@ Public Class ControlsTests
                        labels.Refresh()
                        WaitFor(Function() False, 300)
                        Assert.False(labels.IsDisposed)
+                       ' The Ramp2 and Sine2 demos move and resize within the window on live values; the Sine2 one grows past 2 px.
+                       AssertWithin(labels, labels.OpcControlsLabel10, labels.OpcControlsLabel6)
+                       Assert.True(WaitFor(Function() labels.OpcControlsLabel12.Height > 2, 8000))
+                       AssertWithin(labels, labels.OpcControlsLabel12, labels.OpcControlsLabelResizeHorizontal)
+                       SetTag("Pump.Value", False)
+                       Assert.True(WaitFor(Function() labels.OpcControlsLabelBackColor.BackColor = Color.Red))
                    Finally
                        SetTag("Pump.Value", False)
                    End Try
@@ -180,20 +194,20 @@ Public Class ControlsTests
     End Sub
 
     <Fact>
-    Public Sub PictureBoxesFollowThePumpAndRamp2()
+    Public Sub PictureBoxesFollowThePumpRamp2AndSine2()
         UI.Run(Sub()
                    Dim main = StartMain()
                    Dim pictures = Open(Of FormPictureBoxes)(main, main.ToolStripMenuItemPictureBoxes)
-                   Dim ramp2 = DataService.Tags("Ramp2")
                    Try
-                       ramp2.Simulation = ""
-                       SetTag("Ramp2.Value", 1)
                        SetTag("Pump.Value", True)
-                       Dim stretch = pictures.OpcControlsPictureBoxResizeBothStretchRamp
-                       Assert.True(WaitFor(Function() stretch.Bounds = New Rectangle(520, 288, 80, 80) AndAlso Not pictures.OpcControlsPictureBoxVisibleOff.Visible AndAlso
+                       Assert.True(WaitFor(Function() pictures.OpcControlsPictureBoxBackColor.BackColor = Color.Green AndAlso Not pictures.OpcControlsPictureBoxVisibleOff.Visible AndAlso
                                                Not pictures.OpcControlsPictureBoxEnabledOff.Enabled))
+                       ' Ramp2 stretches and Sine2 moves the pictures within the window on live values; the Sine2 one moves past its first 10 px.
+                       Assert.True(WaitFor(Function() pictures.OpcControlsPictureBoxMoveH.Left > 50, 8000))
+                       WaitFor(Function() False, 300)
+                       AssertWithin(pictures, pictures.OpcControlsPictureBoxMoveH, pictures.OpcControlsPictureBox1, pictures.OpcControlsPictureBoxResizeBothStretchRamp,
+                                    pictures.OpcControlsPictureBoxResizeHStretchRamp, pictures.OpcControlsPictureBoxResizeVStrecthRamp)
                    Finally
-                       ramp2.Simulation = "Ramp"
                        SetTag("Pump.Value", False)
                    End Try
                End Sub)
@@ -284,7 +298,7 @@ Public Class ControlsTests
                End Sub)
     End Sub
 
-    ''' <summary>A node that is not reached gives each control its bad-quality settings, or its own look where it has none.</summary>
+    ''' <summary>A node that is not reached gives each control its bad-quality settings, or its own look where it has none; a label without a Visible tag hides.</summary>
     <Fact>
     Public Sub UnreachedNodeShowsBadQuality()
         UI.Run(Sub()
@@ -294,13 +308,13 @@ Public Class ControlsTests
                    Try
                        main.OpcControlsNetworkNodes1.AddNetworkNodeAlias("localhost", "unreached-node")
                        Assert.True(WaitFor(Function() tanks.OpcControlsLabelTank1Level.BackColor = Color.Gold AndAlso tanks.OpcControlsButtonPump.ImageIndex = 2 AndAlso
-                                               labels.OpcControlsLabelPump.Text = "?" AndAlso Not labels.OpcControlsLabelVisibleOff.Visible))
+                                               labels.OpcControlsLabelPump.Text = "?" AndAlso Not labels.OpcControlsLabelVisibleOff.Visible AndAlso Not labels.OpcControlsRandom2.Visible))
                        Assert.Equal(279, tanks.OpcControlsLabelTank1Level.Top)
                        Assert.Equal("0.000 Ft.", tanks.OpcControlsLabelTank1Level.Text)
                    Finally
                        main.OpcControlsNetworkNodes1.AddNetworkNodeAlias("localhost", "localhost")
                    End Try
-                   Assert.True(WaitFor(Function() labels.OpcControlsLabelPump.Text = "Pump Off" AndAlso labels.OpcControlsLabelVisibleOff.Visible))
+                   Assert.True(WaitFor(Function() labels.OpcControlsLabelPump.Text = "Pump Off" AndAlso labels.OpcControlsLabelVisibleOff.Visible AndAlso labels.OpcControlsRandom2.Visible))
                End Sub)
     End Sub
 

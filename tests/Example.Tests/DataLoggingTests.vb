@@ -17,6 +17,7 @@ Public Class DataLoggingTests
                    form.ComboBoxProvider.SelectedItem = "Access"
                    Assert.False(form.TextBoxDBServer.Enabled)
                    form.CheckBoxUseWindowsAuthentication.Checked = False
+                   Assert.True(form.TextBoxUserName.Enabled)
                    form.CheckBoxLogToDB.Checked = False
                    Assert.False(form.ComboBoxProvider.Enabled OrElse form.TextBoxTable.Enabled OrElse form.TextBoxUserName.Enabled)
                    form.CheckBoxLogToCSV.Checked = False
@@ -34,6 +35,9 @@ Public Class DataLoggingTests
                    Dim nanoseconds = rows.Skip(1).Select(Function(r) CInt(r.Split(","c)(3))).ToArray()
                    Assert.Equal((nanoseconds(0) + 100) Mod 1000, nanoseconds(1))
                    DataService.LoggingGroups.Remove("Data Logging Example")
+                   For Each tag In {"Tag 1", "Tag 2", "Tag 3", "Trigger"}
+                       DataService.Write("", "Data Logging." & tag & ".Value", 0)
+                   Next
                End Sub)
         IO.Directory.Delete(folder, True)
     End Sub

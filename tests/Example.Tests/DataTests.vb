@@ -29,29 +29,34 @@ Public Class DataTests
         UI.Run(Sub()
                    Dim main = StartMain()
                    Dim form = Open(Of FormWriteValues)(main, main.ToolStripMenuItemWriteValues)
-                   form.ButtonTurnPumpOn.PerformClick()
-                   Assert.Equal(True, TagValue("Pump.Value"))
-                   form.ButtonTurnPumpOff.PerformClick()
-                   Assert.Equal(False, TagValue("Pump.Value"))
+                   Try
+                       form.ButtonTurnPumpOn.PerformClick()
+                       Assert.Equal(True, TagValue("Pump.Value"))
+                       form.ButtonTurnPumpOff.PerformClick()
+                       Assert.Equal(False, TagValue("Pump.Value"))
 
-                   form.TextBoxValue.Text = "42.5"
-                   form.ButtonWriteValue.PerformClick()
-                   Assert.Equal(42.5, TagValue("Write OPC Output.Value"))
-                   form.TextBoxValue.Text = "forty"
-                   Assert.Equal({"Change Value|Value is not a Number"}, Dialogs(Sub() form.ButtonWriteValue.PerformClick()))
-                   Assert.Equal(42.5, TagValue("Write OPC Output.Value"))
+                       form.TextBoxValue.Text = "42.5"
+                       form.ButtonWriteValue.PerformClick()
+                       Assert.Equal(42.5, TagValue("Write OPC Output.Value"))
+                       form.TextBoxValue.Text = "forty"
+                       Assert.Equal({"Change Value|Value is not a Number"}, Dialogs(Sub() form.ButtonWriteValue.PerformClick()))
+                       Assert.Equal(42.5, TagValue("Write OPC Output.Value"))
 
-                   Dim expect = Function(caption As String, written As String) caption & "|" & String.Join("", {"Pump.Value", "Write OPC Output.Value", "Write String.Value"}.Select(Function(t) written & t & " = Success" & Environment.NewLine))
-                   Assert.Equal({expect("Sync Write Results", "")}, Dialogs(Sub() form.ButtonSyncWriteTags.PerformClick()))
-                   Assert.Equal("Sync Write To String", TagValue("Write String.Value"))
-                   Assert.Equal({expect("Sync Write with Confirmations Results", "")}, Dialogs(Sub() form.ButtonSyncWriteTagsWithConfirmation.PerformClick()))
-                   Assert.Equal(100.0, TagValue("Write OPC Output.Value"))
-                   Assert.Equal({expect("WriteOPCItems Results", "OPCSystems.NET\Local.")}, Dialogs(Sub() form.ButtonWriteOPCItems.PerformClick()))
-                   Assert.Equal(True, TagValue("Pump.Value"))
-                   DataService.Write("", "Write String.Value", "")
-                   Assert.Single(Dialogs(Sub() form.ButtonWriteOPCItemsWithoutResults.PerformClick()), "Values written|Values transfered to service, no result will be returned to keep call non blocking")
-                   Assert.Equal("Write OPC Items", TagValue("Write String.Value"))
-                   DataService.Write("", "Pump.Value", False)
+                       Dim expect = Function(caption As String, written As String) caption & "|" & String.Join("", {"Pump.Value", "Write OPC Output.Value", "Write String.Value"}.Select(Function(t) written & t & " = Success" & Environment.NewLine))
+                       Assert.Equal({expect("Sync Write Results", "")}, Dialogs(Sub() form.ButtonSyncWriteTags.PerformClick()))
+                       Assert.Equal("Sync Write To String", TagValue("Write String.Value"))
+                       Assert.Equal({expect("Sync Write with Confirmations Results", "")}, Dialogs(Sub() form.ButtonSyncWriteTagsWithConfirmation.PerformClick()))
+                       Assert.Equal(100.0, TagValue("Write OPC Output.Value"))
+                       Assert.Equal({expect("WriteOPCItems Results", "OPCSystems.NET\Local.")}, Dialogs(Sub() form.ButtonWriteOPCItems.PerformClick()))
+                       Assert.Equal(True, TagValue("Pump.Value"))
+                       DataService.Write("", "Write String.Value", "")
+                       Assert.Single(Dialogs(Sub() form.ButtonWriteOPCItemsWithoutResults.PerformClick()), "Values written|Values transfered to service, no result will be returned to keep call non blocking")
+                       Assert.Equal("Write OPC Items", TagValue("Write String.Value"))
+                   Finally
+                       DataService.Write("", "Pump.Value", False)
+                       DataService.Write("", "Write OPC Output.Value", 0)
+                       DataService.Write("", "Write String.Value", "")
+                   End Try
                End Sub)
     End Sub
 
