@@ -176,7 +176,7 @@ Public Class FormConfigureSecurity
         Next
 
         If ComboBoxGetSecurityParameterStrings.Items.Count > 0 Then
-            ComboBoxGetSecurityParameterStrings.SelectedIndex = 1
+            ComboBoxGetSecurityParameterStrings.SelectedIndex = 0
         End If
 
     End Sub
@@ -263,7 +263,7 @@ Public Class FormConfigureSecurity
             Next
 
             If ComboBoxGetSecurity_Parameter_Values.Items.Count > 0 Then
-                ComboBoxGetSecurity_Parameter_Values.SelectedIndex = 1
+                ComboBoxGetSecurity_Parameter_Values.SelectedIndex = 0
             End If
         Else
             'Display the error
@@ -408,7 +408,7 @@ Public Class FormConfigureSecurity
         Next
 
         If ComboBoxGetSecurityUserParameterStrings.Items.Count > 0 Then
-            ComboBoxGetSecurityUserParameterStrings.SelectedIndex = 1
+            ComboBoxGetSecurityUserParameterStrings.SelectedIndex = 0
         End If
 
     End Sub
@@ -491,7 +491,7 @@ Public Class FormConfigureSecurity
             Next
 
             If ComboBoxGetSecurityUser_Parameter_Values.Items.Count > 0 Then
-                ComboBoxGetSecurityUser_Parameter_Values.SelectedIndex = 1
+                ComboBoxGetSecurityUser_Parameter_Values.SelectedIndex = 0
             End If
         Else
             'Display the error

@@ -61,6 +61,8 @@ Public Class SecurityTests
                        f.ButtonGetSecurityGroupNames.PerformClick()
                        f.ComboBoxGetSecurityGroupNames.SelectedItem = "job39group"
                        f.ButtonGetSecurityParameterStrings.PerformClick()
+                       Assert.Equal("GroupName", f.TextBoxParameter.Text)
+                       f.TextBoxParameter.Text = "Description"
                        f.TextBoxValueToSet.Text = "Operators"
                        f.ButtonSetSecurity_Parameter_Value.PerformClick()
                        Assert.Equal("Parameter Successfully Updated.", f.LabelSetSecurity_Parameter_ValueResult.Text)
@@ -73,6 +75,7 @@ Public Class SecurityTests
                        f.ButtonGetSecurityUserNames.PerformClick()
                        f.ComboBoxGetSecurityUserNames.SelectedItem = "job39user"
                        f.ButtonGetSecurityUserParameterStrings.PerformClick()
+                       Assert.Equal("UserName", f.TextBoxUserParameter.Text)
                        f.TextBoxUserParameter.Text = "SecurityGroup"
                        f.TextBoxUserValueToSet.Text = "job39group"
                        f.ButtonSetSecurityUser_Parameter_Value.PerformClick()
