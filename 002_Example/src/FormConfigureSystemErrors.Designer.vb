@@ -89,7 +89,6 @@ Partial Class FormConfigureSystemErrors
         '
         Me.ComboBoxSystemType.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ComboBoxSystemType.Items.AddRange(New Object() {"localhost"})
         Me.ComboBoxSystemType.Location = New System.Drawing.Point(117, 125)
         Me.ComboBoxSystemType.MaxDropDownItems = 20
         Me.ComboBoxSystemType.Name = "ComboBoxSystemType"
@@ -118,7 +117,6 @@ Partial Class FormConfigureSystemErrors
         '
         Me.ComboBoxGroup.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ComboBoxGroup.Items.AddRange(New Object() {"localhost"})
         Me.ComboBoxGroup.Location = New System.Drawing.Point(117, 152)
         Me.ComboBoxGroup.MaxDropDownItems = 20
         Me.ComboBoxGroup.Name = "ComboBoxGroup"
@@ -138,7 +136,6 @@ Partial Class FormConfigureSystemErrors
         '
         Me.ComboBoxCategory.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ComboBoxCategory.Items.AddRange(New Object() {"localhost"})
         Me.ComboBoxCategory.Location = New System.Drawing.Point(117, 179)
         Me.ComboBoxCategory.MaxDropDownItems = 20
         Me.ComboBoxCategory.Name = "ComboBoxCategory"
