@@ -47,6 +47,17 @@ Public Class FormConfigureSystemErrors
         TextBoxNetworkNode.Text = ComboBoxNetworkNodes.SelectedItem.ToString()
     End Sub
 
+    Private Sub ComboBoxSystemType_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles ComboBoxSystemType.SelectionChangeCommitted
+        'a new system type invalidates the group and category lists
+        ComboBoxGroup.Items.Clear()
+        ComboBoxCategory.Items.Clear()
+    End Sub
+
+    Private Sub ComboBoxGroup_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles ComboBoxGroup.SelectionChangeCommitted
+        'a new group invalidates the category list
+        ComboBoxCategory.Items.Clear()
+    End Sub
+
     Private Sub ButtonGetSystemErrors_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonGetSystemErrors.Click
 
         'display wait cursor

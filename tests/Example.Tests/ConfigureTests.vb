@@ -208,6 +208,11 @@ Public Class ConfigureTests
                    form.ComboBoxCategory.SelectedItem = "Error - RemoveGroup"
                    form.ButtonGetSystemErrors.PerformClick()
                    Assert.EndsWith(" Group Job42 Missing not found.", form.ComboBoxPreviousMessages.Items(0).ToString())
+                   ' Picking a system type again, as a user does in its list, starts over at its groups.
+                   GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.ComboBoxSystemType, {EventArgs.Empty})
+                   form.ButtonGetSystemErrors.PerformClick()
+                   Assert.Contains("Error - Groups", Texts(form.ComboBoxGroup.Items))
+                   Assert.Empty(form.ComboBoxPreviousMessages.Items)
                    form.ButtonReset.PerformClick()
                    Assert.Empty(form.ComboBoxCategory.Items)
                    form.ButtonGetSystemErrors.PerformClick()
