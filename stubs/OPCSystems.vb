@@ -208,14 +208,17 @@ Namespace OPCSystems
             Return tags.Count & " tags imported."
         End Function
 
-        ''' <summary>Creates or replaces the logging groups of the lines after the header, each value under its header column's name.</summary>
+        ''' <summary>Creates or replaces the logging groups of the lines after the header, each value under its header column's name; a quoted value may hold commas.</summary>
         Public Function DataLoggingCSVImport(ByVal Lines() As String, ByVal NetworkNode As String, ByRef ErrorString As String) As String
             Dim header() As String = If(Lines.Length > 0, Lines(0).Split(","c).Select(Function(c) c.Trim()).ToArray(), New String() {})
             Dim groups As New List(Of StandIn.LoggingGroup)
             Dim reason As String = If(header.Contains("Logging Group Name", StringComparer.OrdinalIgnoreCase), Nothing, "The header has no Logging Group Name column.")
             For i As Integer = 1 To Lines.Length - 1
                 If reason IsNot Nothing Then Exit For
-                Dim f() As String = Lines(i).Split(","c)
+                Dim f() As String
+                Using line As New Microsoft.VisualBasic.FileIO.TextFieldParser(New IO.StringReader(Lines(i))) With {.Delimiters = {","}}
+                    f = If(line.ReadFields(), {""})
+                End Using
                 Dim group As New StandIn.LoggingGroup
                 For c As Integer = 0 To Math.Min(header.Length, f.Length) - 1
                     group.Settings(header(c)) = f(c).Trim()

@@ -92,8 +92,8 @@ Public Class FormDataLogging
         Dim strSetupDataLoggingResult As String = Nothing
         Dim strResult As String = Nothing
 
-        ' One header line and one group line. The values are joined by plain commas with no
-        ' quoting, so a text box holding a comma shifts every later column.
+        ' One header line and one group line. The values are joined by commas, and a text box
+        ' value holding a comma is quoted so it stays in its own column.
         Dim arrayLoggingInfo(1) As String
 
         'Header.
@@ -102,12 +102,12 @@ Public Class FormDataLogging
         'Data Logging Setup.
         arrayLoggingInfo(1) = "Data Logging Example,EventDriven,1,Data Logging.Trigger.Value,1,1,1," & CheckBoxLogToDB.Checked.ToString() & "," & _
                                                         ComboBoxProvider.SelectedItem.ToString() & "," & _
-                                                        TextBoxDBServer.Text & "," & TextBoxDatabase.Text & "," & _
-                                                        TextBoxTable.Text & "," & _
+                                                        CsvField(TextBoxDBServer.Text) & "," & CsvField(TextBoxDatabase.Text) & "," & _
+                                                        CsvField(TextBoxTable.Text) & "," & _
                                                         CheckBoxUseWindowsAuthentication.Checked.ToString() & "," & _
-                                                        TextBoxUserName.Text & "," & TextBoxPassword.Text & "," & _
+                                                        CsvField(TextBoxUserName.Text) & "," & CsvField(TextBoxPassword.Text) & "," & _
                                                         CheckBoxLogToCSV.Checked.ToString() & "," & _
-                                                        TextBoxCSVPath.Text & "," & TextBoxCSVFile.Text & ",Last Column"
+                                                        CsvField(TextBoxCSVPath.Text) & "," & CsvField(TextBoxCSVFile.Text) & ",Last Column"
         Dim strError As String = ""
         ' The group has to exist before its database fields can be set. A failure here stops
         ' before the second call.
@@ -259,6 +259,11 @@ Public Class FormDataLogging
         ' ToString on it.
         ComboBoxProvider.SelectedIndex = 0
     End Sub
+
+    Private Shared Function CsvField(value As String) As String
+        If value Is Nothing OrElse value.IndexOf(","c) < 0 Then Return value
+        Return """" & value.Replace("""", """""") & """"
+    End Function
 
     Private Sub ButtonViewVideo_Click(sender As System.Object, e As System.EventArgs) Handles ButtonViewVideo.Click
         Try

@@ -4,7 +4,7 @@ Imports StandIn
 Public Class DataLoggingTests
     <Fact>
     Public Sub DataLoggingLogsTheThousandRowsToCSV()
-        Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "Job27-" & Guid.NewGuid().ToString("N"))).FullName
+        Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "Job27, " & Guid.NewGuid().ToString("N"))).FullName
         UI.Run(Sub()
                    Dim main = StartMain()
                    main.ToolStripMenuItemDataLogging.PerformClick()
