@@ -60,9 +60,10 @@ Public Class FormMain
             Me.Text = "OPC Systems.NET Example Connected to " + ModuleNetworkNode.NetworkNode
         End If
 
-        ' The data logging window has its own helper, which is called only when that window is
-        ' opened from its menu item.
+        ' The data logging window's helper is also called when that window is opened from its
+        ' menu item.
         SetNetworkNodeTanks()
+        SetNetworkNodeDataLogging()
         SetNetworkNodeAll()
         SetNetworkNodeTrend()
         SetNetworkNodeAlarm()
@@ -758,7 +759,7 @@ Public Class FormMain
     End Sub
 
     ''' <summary>
-    ''' This is the only caller of SetNetworkNodeDataLogging.
+    ''' SetNetworkNodeDataLogging is also called from SetAllFormsToNetworkNode.
     ''' </summary>
     Private Sub ToolStripMenuItemDataLogging_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItemDataLogging.Click
         If frmDataLogging Is Nothing Then

@@ -66,6 +66,7 @@ Public Class DataTests
                    Dim main = StartMain()
                    Dim options = Open(Of FormConfigureOptions)(main, main.ToolStripMenuItemConfigureOptions)
                    Dim read = Open(Of FormReadValues)(main, main.ToolStripMenuItemReadValues)
+                   Dim logging = Open(Of FormDataLogging)(main, main.ToolStripMenuItemDataLogging)
                    Try
                        SetNode(main, "far-node", False)
                        Assert.Equal("", ModuleNetworkNode.NetworkNode)
@@ -74,6 +75,7 @@ Public Class DataTests
                        SetNode(main, "far-node")
                        Assert.StartsWith("OPC Systems.NET Example Connected to far-node", main.Text)
                        Assert.Equal("far-node", options.TextBoxNetworkNode.Text)
+                       Assert.Equal("far-node", logging.TextBoxNetworkNode.Text)
                        Assert.Equal(String.Join(Environment.NewLine, {"Sync Read Results|Ramp.Value = Bad Quality", "Sine.Value = Bad Quality", "Random.Value = Bad Quality", ""}),
                                     Dialogs(Sub() read.ButtonSyncRead.PerformClick()).Single())
                    Finally
