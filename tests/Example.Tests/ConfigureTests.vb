@@ -13,15 +13,15 @@ Public Class ConfigureTests
                    form.TextBoxReferenceGroup.Text = "Tanks"
                    form.ButtonGetGroupNames.PerformClick()
                    Assert.Equal({"Tank 1", "Tank 2"}, Texts(form.ComboBoxGetGroupNames.Items))
-                   form.TextBoxGroup.Text = "Job37"
+                   form.TextBoxGroup.Text = "Boiler"
                    form.ButtonAddGroup.PerformClick()
                    Assert.Equal("Group successfully added.", form.LabelAddGroupResult.Text)
-                   form.TextBoxNewGroupName.Text = "Job37 Renamed"
+                   form.TextBoxNewGroupName.Text = "Boiler Renamed"
                    form.ButtonRenameGroup.PerformClick()
                    Assert.Equal("Group successfully renamed.", form.LabelRenameGroupResult.Text)
                    form.ButtonGetGroupNames.PerformClick()
-                   Assert.Equal({"Job37 Renamed", "Tank 1", "Tank 2"}, Texts(form.ComboBoxGetGroupNames.Items))
-                   form.TextBoxGroup.Text = "Job37 Renamed"
+                   Assert.Equal({"Boiler Renamed", "Tank 1", "Tank 2"}, Texts(form.ComboBoxGetGroupNames.Items))
+                   form.TextBoxGroup.Text = "Boiler Renamed"
                    form.ButtonRemoveGroup.PerformClick()
                    Assert.Equal("Group successfully removed.", form.LabelRemoveGroupResult.Text)
                    form.ButtonGetGroupNames.PerformClick()
@@ -52,15 +52,15 @@ Public Class ConfigureTests
                    form.TextBoxReferenceGroup.Text = "No Such Group"
                    Assert.Equal({"Error|Reference group No Such Group not found."}, Dialogs(Sub() form.ButtonGetGroupNames.PerformClick()))
                    ' A group's tags move with it when it is renamed and go when it is removed.
-                   DataService.AddTag("Job37 Errors.Tag", "Integer")
+                   DataService.AddTag("Boiler Errors.Tag", "Integer")
                    form.TextBoxReferenceGroup.Text = ""
-                   form.TextBoxGroup.Text = "Job37 Errors"
-                   form.TextBoxNewGroupName.Text = "Job37 Moved"
+                   form.TextBoxGroup.Text = "Boiler Errors"
+                   form.TextBoxNewGroupName.Text = "Boiler Moved"
                    form.ButtonRenameGroup.PerformClick()
-                   Assert.True(DataService.Tags.ContainsKey("Job37 Moved.Tag"))
-                   form.TextBoxGroup.Text = "Job37 Moved"
+                   Assert.True(DataService.Tags.ContainsKey("Boiler Moved.Tag"))
+                   form.TextBoxGroup.Text = "Boiler Moved"
                    form.ButtonRemoveGroup.PerformClick()
-                   Assert.False(DataService.Tags.Keys.Any(Function(k) k.StartsWith("Job37")))
+                   Assert.False(DataService.Tags.Keys.Any(Function(k) k.StartsWith("Boiler")))
                    form.TextBoxNetworkNode.Text = "unreached-node"
                    form.ButtonAddGroup.PerformClick()
                    Assert.Equal("OPC Systems Service not reached.", form.LabelAddGroupResult.Text)
@@ -71,10 +71,10 @@ Public Class ConfigureTests
     Public Sub TrendPointsListGroupsTagsParametersLoggingNamesAndHistoryTags()
         UI.Run(Sub()
                    Dim result As String = ""
-                   ModuleNetworkNode.OPCSystemsComponent1.DataLoggingCSVImport({"Logging Group Name,Logging Type", "Job38 Logging,EventDriven"}, "", result)
-                   ModuleNetworkNode.OPCSystemsComponent1.SetDataLogging_Parameter_Value("DBFields", New Object() {2, 1, "Level", New String() {"Tanks.Tank 1.Level.Value"}, "Float", 100}, "Job38 Logging", "", result)
+                   ModuleNetworkNode.OPCSystemsComponent1.DataLoggingCSVImport({"Logging Group Name,Logging Type", "Trend Logging,EventDriven"}, "", result)
+                   ModuleNetworkNode.OPCSystemsComponent1.SetDataLogging_Parameter_Value("DBFields", New Object() {2, 1, "Level", New String() {"Tanks.Tank 1.Level.Value"}, "Float", 100}, "Trend Logging", "", result)
                    ' A group without tags holds no trend points.
-                   DataService.Groups.Add("Tanks.Job38 Empty")
+                   DataService.Groups.Add("Tanks.Trend Empty")
                    Dim main = StartMain()
                    Dim form = Open(Of FormConfigureTrendPoints)(main, main.ToolStripMenuItemConfigureTrendPoints)
                    form.ButtonGetNetworkNodes.PerformClick()
@@ -90,12 +90,12 @@ Public Class ConfigureTests
                    form.ButtonGetTrendPointParameterNames.PerformClick()
                    Assert.Equal({"Value", "HighHighAlarmLimit", "HighAlarmLimit"}, Texts(form.ComboBoxGetTrendPointParameterNames.Items))
                    form.ButtonGetDataLoggingNames.PerformClick()
-                   Assert.Contains("Job38 Logging", Texts(form.ComboBoxGetDataLoggingNames.Items))
-                   form.ComboBoxGetDataLoggingNames.SelectedItem = "Job38 Logging"
+                   Assert.Contains("Trend Logging", Texts(form.ComboBoxGetDataLoggingNames.Items))
+                   form.ComboBoxGetDataLoggingNames.SelectedItem = "Trend Logging"
                    form.ButtonGetHistoryTagNames.PerformClick()
                    Assert.Equal({"Tanks.Tank 1.Level.Value"}, Texts(form.ComboBoxGetHistoryTagNames.Items))
-                   DataService.LoggingGroups.Remove("Job38 Logging")
-                   DataService.Groups.Remove("Tanks.Job38 Empty")
+                   DataService.LoggingGroups.Remove("Trend Logging")
+                   DataService.Groups.Remove("Tanks.Trend Empty")
                End Sub)
     End Sub
 
@@ -166,7 +166,7 @@ Public Class ConfigureTests
 
     <Fact>
     Public Sub OptionsSaveAndLoadTheConfiguration()
-        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "Job41-" & Guid.NewGuid().ToString("N"))
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "Options-" & Guid.NewGuid().ToString("N"))
         Dim before = DataService.OptionsFolder
         UI.Run(Sub()
                    DataService.OptionsFolder = folder
@@ -175,16 +175,16 @@ Public Class ConfigureTests
                    form.ButtonGetNetworkNodes.PerformClick()
                    Assert.Equal("localhost", form.TextBoxNetworkNode.Text)
                    Assert.Equal({"Error|No options saved yet: " & IO.Path.Combine(folder, "Options.txt") & " not found"}, Dialogs(Sub() form.ButtonLoadOptions.PerformClick()))
-                   DataService.Groups.Add("Job41 Saved")
+                   DataService.Groups.Add("Options Saved")
                    Assert.Empty(Dialogs(Sub() form.ButtonSaveOptions.PerformClick()))
-                   DataService.Groups.Remove("Job41 Saved")
+                   DataService.Groups.Remove("Options Saved")
                    DataService.Tags("Tanks.Tank 1.Level").Parameters.Remove("HighAlarmLimit")
-                   DataService.AddTag("Job41 Unsaved", "String")
+                   DataService.AddTag("Options Unsaved", "String")
                    Assert.Empty(Dialogs(Sub() form.ButtonLoadOptions.PerformClick()))
-                   Assert.Contains("Job41 Saved", DataService.Groups)
+                   Assert.Contains("Options Saved", DataService.Groups)
                    Assert.Equal(12.0, DataService.Tags("Tanks.Tank 1.Level").Parameters("HighAlarmLimit").Value)
-                   Assert.False(DataService.Tags.ContainsKey("Job41 Unsaved"))
-                   DataService.Groups.Remove("Job41 Saved")
+                   Assert.False(DataService.Tags.ContainsKey("Options Unsaved"))
+                   DataService.Groups.Remove("Options Saved")
                    form.TextBoxNetworkNode.Text = "unreached-node"
                    Assert.Equal({"Error|OPC Systems Service not reached on unreached-node."}, Dialogs(Sub() form.ButtonSaveOptions.PerformClick()))
                    DataService.OptionsFolder = before
@@ -196,7 +196,7 @@ Public Class ConfigureTests
     Public Sub SystemErrorsWalkTypesGroupsCategoriesAndMessages()
         UI.Run(Sub()
                    Dim result As String = ""
-                   ModuleNetworkNode.OPCSystemsComponent1.RemoveGroup("Job42 Missing", "", "", result)
+                   ModuleNetworkNode.OPCSystemsComponent1.RemoveGroup("Missing Group", "", "", result)
                    Dim main = StartMain()
                    Dim form = Open(Of FormConfigureSystemErrors)(main, main.SystemErrorsToolStripMenuItem)
                    form.ButtonGetNetworkNodes.PerformClick()
@@ -207,7 +207,7 @@ Public Class ConfigureTests
                    form.ButtonGetSystemErrors.PerformClick()
                    form.ComboBoxCategory.SelectedItem = "Error - RemoveGroup"
                    form.ButtonGetSystemErrors.PerformClick()
-                   Assert.EndsWith(" Group Job42 Missing not found.", form.ComboBoxPreviousMessages.Items(0).ToString())
+                   Assert.EndsWith(" Group Missing Group not found.", form.ComboBoxPreviousMessages.Items(0).ToString())
                    ' Picking a system type again, as a user does in its list, starts over at its groups.
                    GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.ComboBoxSystemType, {EventArgs.Empty})
                    form.ButtonGetSystemErrors.PerformClick()
@@ -227,15 +227,15 @@ Public Class ConfigureTests
                    Dim result As String = ""
                    Dim active As Boolean() = Nothing
                    Dim component = ModuleNetworkNode.OPCSystemsComponent1
-                   component.RenameGroup("Job42 Missing", "Job42 Other", "", "", result)
+                   component.RenameGroup("Missing Group", "Other Group", "", "", result)
                    Dim categories = component.GetSystemErrors("OPCSystems", "Groups", "", active, "", result)
                    Assert.True(active(Array.IndexOf(categories, "RenameGroup")))
-                   component.AddGroup("Job42 Renamed", "", "", result)
-                   component.RenameGroup("Job42 Renamed", "Job42 Done", "", "", result)
-                   component.RemoveGroup("Job42 Done", "", "", result)
+                   component.AddGroup("Renamed Group", "", "", result)
+                   component.RenameGroup("Renamed Group", "Done Group", "", "", result)
+                   component.RemoveGroup("Done Group", "", "", result)
                    categories = component.GetSystemErrors("OPCSystems", "Groups", "", active, "", result)
                    Assert.False(active(Array.IndexOf(categories, "RenameGroup")))
-                   Assert.EndsWith(" Group Job42 Missing not found.", component.GetSystemErrors("OPCSystems", "Groups", "RenameGroup", active, "", result)(0))
+                   Assert.EndsWith(" Group Missing Group not found.", component.GetSystemErrors("OPCSystems", "Groups", "RenameGroup", active, "", result)(0))
                    component.GetSystemErrors("No Such Type", "", "", active, "", result)
                    Assert.Equal("No system errors under No Such Type.", result)
                    component.GetSystemErrors("", "", "", active, "unreached-node", result)

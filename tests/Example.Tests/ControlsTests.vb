@@ -3,8 +3,8 @@ Imports System.Reflection
 Imports StandIn
 
 ''' <summary>
-''' Jobs 5, 6, 11 to 18 and 21 to 24: the windows' data-bound controls follow their tags and write
-''' them back; then the rules and error paths of the binding.
+''' The windows' data-bound controls follow their tags and write them back; then the rules and
+''' error paths of the binding.
 ''' </summary>
 Public Class ControlsTests
 

@@ -4,7 +4,7 @@ Imports StandIn
 Public Class DataLoggingTests
     <Fact>
     Public Sub DataLoggingLogsTheThousandRowsToCSV()
-        Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "Job27, " & Guid.NewGuid().ToString("N"))).FullName
+        Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "Logging, " & Guid.NewGuid().ToString("N"))).FullName
         UI.Run(Sub()
                    Dim main = StartMain()
                    main.ToolStripMenuItemDataLogging.PerformClick()
@@ -44,29 +44,29 @@ Public Class DataLoggingTests
 
     <Fact>
     Public Sub LoggingGroupLogsOnlyWhenItsTriggerRises()
-        Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "Job27-" & Guid.NewGuid().ToString("N"))).FullName
+        Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "Logging-" & Guid.NewGuid().ToString("N"))).FullName
         UI.Run(Sub()
                    Dim result As String = ""
                    Dim component = ModuleNetworkNode.OPCSystemsComponent1
-                   component.TagCSVImport({"Tag,Data Type", "Job27 Rise.Trigger,Boolean", "Job27 Rise.Count,Integer"}, "", result)
+                   component.TagCSVImport({"Tag,Data Type", "Rise.Trigger,Boolean", "Rise.Count,Integer"}, "", result)
                    component.DataLoggingCSVImport({"Logging Group Name,Logging Type,Logging Active,Tag For Event Driven Logging,Log To CSV,Path For CSV File Name,CSV File Name",
-                                                   "Job27 Rise,EventDriven,1,Job27 Rise.Trigger.Value,True," & folder & ",Rise.txt"}, "", result)
-                   component.SetDataLogging_Parameter_Value("DBFields", New Object() {2, 1, "Count", New String() {"Job27 Rise.Count.Value"}, "Integer", 100}, "Job27 Rise", "", result)
+                                                   "Rise,EventDriven,1,Rise.Trigger.Value,True," & folder & ",Rise.txt"}, "", result)
+                   component.SetDataLogging_Parameter_Value("DBFields", New Object() {2, 1, "Count", New String() {"Rise.Count.Value"}, "Integer", 100}, "Rise", "", result)
                    For Each value In {True, True, False, True}
-                       DataService.Write("", "Job27 Rise.Count.Value", If(value, 1, 0) + DataService.Read("", "Job27 Rise.Count.Value").Value)
-                       DataService.Write("", "Job27 Rise.Trigger.Value", value)
+                       DataService.Write("", "Rise.Count.Value", If(value, 1, 0) + DataService.Read("", "Rise.Count.Value").Value)
+                       DataService.Write("", "Rise.Trigger.Value", value)
                    Next
                    Dim rows = IO.File.ReadAllLines(IO.Path.Combine(folder, "Rise.txt"))
                    Assert.Equal({"Count", "1", "3"}, rows.Select(Function(r) r.Split(","c).Last()).ToArray())
                    ' A folder that isn't there is a system error of the logging.
-                   DataService.LoggingGroups("Job27 Rise").Settings("Path For CSV File Name") = IO.Path.Combine(folder, "missing")
-                   DataService.Write("", "Job27 Rise.Trigger.Value", False)
-                   DataService.Write("", "Job27 Rise.Trigger.Value", True)
+                   DataService.LoggingGroups("Rise").Settings("Path For CSV File Name") = IO.Path.Combine(folder, "missing")
+                   DataService.Write("", "Rise.Trigger.Value", False)
+                   DataService.Write("", "Rise.Trigger.Value", True)
                    Assert.True(DataService.SystemErrors.Last().Failed)
                    Assert.Equal("Log To CSV", DataService.SystemErrors.Last().Category)
-                   DataService.LoggingGroups.Remove("Job27 Rise")
-                   DataService.Tags.Remove("Job27 Rise.Trigger")
-                   DataService.Tags.Remove("Job27 Rise.Count")
+                   DataService.LoggingGroups.Remove("Rise")
+                   DataService.Tags.Remove("Rise.Trigger")
+                   DataService.Tags.Remove("Rise.Count")
                End Sub)
         IO.Directory.Delete(folder, True)
     End Sub
@@ -76,15 +76,15 @@ Public Class DataLoggingTests
         UI.Run(Sub()
                    Dim result As String = ""
                    Dim component = ModuleNetworkNode.OPCSystemsComponent1
-                   Assert.Equal("", component.TagCSVImport({"Tag,Data Type", "Job27 Bad.Tag,Double"}, "", result))
-                   Assert.Equal("Line 2: unknown data type ""Double"" for Job27 Bad.Tag.", result)
-                   Assert.False(DataService.Tags.ContainsKey("Job27 Bad.Tag"))
+                   Assert.Equal("", component.TagCSVImport({"Tag,Data Type", "Bad.Tag,Double"}, "", result))
+                   Assert.Equal("Line 2: unknown data type ""Double"" for Bad.Tag.", result)
+                   Assert.False(DataService.Tags.ContainsKey("Bad.Tag"))
                    Assert.Equal(0, component.SetDataLogging_Parameter_Value("DBFields", New Object() {2, 0}, "No Such Logging", "", result))
                    Assert.Equal("Data logging group No Such Logging not found.", result)
-                   component.DataLoggingCSVImport({"Logging Group Name", "Job27 Short"}, "", result)
-                   Assert.Equal(0, component.SetDataLogging_Parameter_Value("DBFields", New Object() {2, 2, "A", "B"}, "Job27 Short", "", result))
+                   component.DataLoggingCSVImport({"Logging Group Name", "Short"}, "", result)
+                   Assert.Equal(0, component.SetDataLogging_Parameter_Value("DBFields", New Object() {2, 2, "A", "B"}, "Short", "", result))
                    Assert.Equal("The DBFields parameter array is too short for its 2 fields.", result)
-                   DataService.LoggingGroups.Remove("Job27 Short")
+                   DataService.LoggingGroups.Remove("Short")
                    ' The window shows a failed setup in its label and a message box.
                    Dim main = StartMain()
                    main.ToolStripMenuItemDataLogging.PerformClick()
@@ -92,7 +92,7 @@ Public Class DataLoggingTests
                    form.TextBoxNetworkNode.Text = "unreached-node"
                    form.CheckBoxLogToDB.Checked = False
                    Assert.Equal({"Error|OPC Systems Service not reached on unreached-node."}, Dialogs(Sub() form.ButtonSetupDataLogging.PerformClick()))
-                   Assert.Equal(-1, component.SetDataLogging_Parameter_Value("DBFields", New Object() {2, 0}, "Job27 Short", "unreached-node", result))
+                   Assert.Equal(-1, component.SetDataLogging_Parameter_Value("DBFields", New Object() {2, 0}, "Short", "unreached-node", result))
                End Sub)
     End Sub
 End Class

@@ -21,7 +21,7 @@ Public Class SecurityTests
         UI.Run(Sub()
                    Dim main = StartMain()
                    Dim security = OpenSecurity(main)
-                   security.TextBoxSecurityUserName.Text = "job4user"
+                   security.TextBoxSecurityUserName.Text = "loginuser"
                    security.ButtonAddSecurityUser.PerformClick()
                    Try
                        security.TextBoxUserParameter.Text = "Password"
@@ -30,11 +30,11 @@ Public Class SecurityTests
 
                        Assert.Equal({"Cannot Log In to Application|Invalid User Name"}, LogIn(main, "", ""))
                        Assert.Contains("Log In nobody|Invalid User Name", LogIn(main, "nobody", "secret"))
-                       Assert.Contains("Log In job4user|Invalid Password", LogIn(main, "job4user", "wrong"))
+                       Assert.Contains("Log In loginuser|Invalid Password", LogIn(main, "loginuser", "wrong"))
                        Assert.True(main.ToolStripMenuItemLogIn.Available)
 
-                       Assert.Empty(LogIn(main, "job4user", "secret"))
-                       Assert.Equal("job4user", main.ToolStripTextBoxCurrentUser.Text)
+                       Assert.Empty(LogIn(main, "loginuser", "secret"))
+                       Assert.Equal("loginuser", main.ToolStripTextBoxCurrentUser.Text)
                        Assert.False(main.ToolStripMenuItemLogIn.Available)
                        Assert.True(main.ToolStripMenuItemLogOff.Available)
 
@@ -55,11 +55,11 @@ Public Class SecurityTests
         Try
             UI.Run(Sub()
                        Dim f = OpenSecurity(StartMain())
-                       f.TextBoxSecurityGroup.Text = "job39group"
+                       f.TextBoxSecurityGroup.Text = "shiftgroup"
                        f.ButtonAddSecurityGroup.PerformClick()
                        Assert.Equal("Group successfully added.", f.LabelAddSecurityGroupResult.Text)
                        f.ButtonGetSecurityGroupNames.PerformClick()
-                       f.ComboBoxGetSecurityGroupNames.SelectedItem = "job39group"
+                       f.ComboBoxGetSecurityGroupNames.SelectedItem = "shiftgroup"
                        f.ButtonGetSecurityParameterStrings.PerformClick()
                        Assert.Equal("GroupName", f.TextBoxParameter.Text)
                        f.TextBoxParameter.Text = "Description"
@@ -69,18 +69,18 @@ Public Class SecurityTests
                        f.ButtonGetSecurity_Parameter_Value.PerformClick()
                        Assert.Equal("Operators", f.LabelGetSecurity_Parameter_ValueResult.Text)
 
-                       f.TextBoxSecurityUserName.Text = "job39user"
+                       f.TextBoxSecurityUserName.Text = "shiftuser"
                        f.ButtonAddSecurityUser.PerformClick()
                        Assert.Equal("User successfully added.", f.LabelAddSecurityUserResult.Text)
                        f.ButtonGetSecurityUserNames.PerformClick()
-                       f.ComboBoxGetSecurityUserNames.SelectedItem = "job39user"
+                       f.ComboBoxGetSecurityUserNames.SelectedItem = "shiftuser"
                        f.ButtonGetSecurityUserParameterStrings.PerformClick()
                        Assert.Equal("UserName", f.TextBoxUserParameter.Text)
                        f.TextBoxUserParameter.Text = "SecurityGroup"
-                       f.TextBoxUserValueToSet.Text = "job39group"
+                       f.TextBoxUserValueToSet.Text = "shiftgroup"
                        f.ButtonSetSecurityUser_Parameter_Value.PerformClick()
                        f.ButtonGetSecurityUser_Parameter_Value.PerformClick()
-                       Assert.Equal("job39group", f.LabelGetSecurityUser_Parameter_ValueResult.Text)
+                       Assert.Equal("shiftgroup", f.LabelGetSecurityUser_Parameter_ValueResult.Text)
 
                        f.TextBoxFilePath.Text = Path.Combine(folder, "Configuration.Security")
                        Assert.Empty(Dialogs(Sub() f.ButtonSaveSecurityConfiguration.PerformClick()))
@@ -88,13 +88,13 @@ Public Class SecurityTests
                        f.ButtonRemoveSecurityGroup.PerformClick()
                        Assert.Equal("Group successfully removed.", f.LabelRemoveSecurityGroupResult.Text)
                        f.ButtonGetSecurityGroupNames.PerformClick()
-                       Assert.DoesNotContain("job39group", Texts(f.ComboBoxGetSecurityGroupNames.Items))
+                       Assert.DoesNotContain("shiftgroup", Texts(f.ComboBoxGetSecurityGroupNames.Items))
 
                        Assert.Empty(Dialogs(Sub() f.ButtonLoadSecurityConfiguration.PerformClick()))
                        f.ButtonGetSecurity_Parameter_Values.PerformClick()
-                       Assert.Equal({"job39group", "Operators", "False"}, Texts(f.ComboBoxGetSecurity_Parameter_Values.Items))
+                       Assert.Equal({"shiftgroup", "Operators", "False"}, Texts(f.ComboBoxGetSecurity_Parameter_Values.Items))
                        f.ButtonGetSecurityUser_Parameter_Values.PerformClick()
-                       Assert.Equal({"job39user", "", "job39group"}, Texts(f.ComboBoxGetSecurityUser_Parameter_Values.Items))
+                       Assert.Equal({"shiftuser", "", "shiftgroup"}, Texts(f.ComboBoxGetSecurityUser_Parameter_Values.Items))
                        f.ButtonRemoveSecurityUser.PerformClick()
                        Assert.Equal("User successfully removed.", f.LabelRemoveSecurityUserResult.Text)
                        f.ButtonRemoveSecurityGroup.PerformClick()

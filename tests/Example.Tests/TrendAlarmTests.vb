@@ -12,11 +12,11 @@ Public Class TrendAlarmTests
                    main.ToolStripMenuItemAll.PerformClick()
                    Dim all = main.MdiChildren.OfType(Of FormAll).Single()
                    Try
-                       SetNode(main, "job7-node")
-                       Assert.Equal({"\\job7-node\Ramp.Value", "\\job7-node\Sine.Value", "\\job7-node\Random.Value", "\\job7-node\Write Float.Value"},
+                       SetNode(main, "trend-node")
+                       Assert.Equal({"\\trend-node\Ramp.Value", "\\trend-node\Sine.Value", "\\trend-node\Random.Value", "\\trend-node\Write Float.Value"},
                                     all.OpcTrendControl1.Pens.Select(Function(p) p.TagPath))
-                       Assert.All(all.OpcTrendControl1.Pens, Sub(p) Assert.Equal("job7-node", p.NetworkNode))
-                       Assert.Equal({"job7-node"}, all.OpcAlarmControl1.AlarmNetworkNodes)
+                       Assert.All(all.OpcTrendControl1.Pens, Sub(p) Assert.Equal("trend-node", p.NetworkNode))
+                       Assert.Equal({"trend-node"}, all.OpcAlarmControl1.AlarmNetworkNodes)
                    Finally
                        SetNode(main, "localhost")
                        ModuleNetworkNode.SetNetworkNode("")
@@ -60,12 +60,12 @@ Public Class TrendAlarmTests
                    Dim main = StartMain()
                    main.ToolStripMenuItemAlarms.PerformClick()
                    Dim alarm = main.MdiChildren.OfType(Of FormAlarm).Single()
-                   alarm.TextBoxCustomAlarmMessage.Text = "job9 message"
+                   alarm.TextBoxCustomAlarmMessage.Text = "custom message"
                    alarm.CheckBoxCustomAlarmActive.Checked = True
                    Try
                        Assert.Empty(Dialogs(Sub() alarm.ButtonAddAlarmProgrammatically.PerformClick()))
                        Assert.True(WaitFor(Function() AlarmList(alarm).Items.Cast(Of ListViewItem).Any(
-                                               Function(i) i.SubItems(2).Text = "job9 message" AndAlso i.SubItems(3).Text = "True")))
+                                               Function(i) i.SubItems(2).Text = "custom message" AndAlso i.SubItems(3).Text = "True")))
                        alarm.OpcAlarmControl1.AlarmNetworkNodes = New String() {}
                        Assert.Equal({"No AlarmNetworkNodes have been defined|Select Network Node to connect to"},
                                     Dialogs(Sub() alarm.ButtonAddAlarmProgrammatically.PerformClick()))
