@@ -204,9 +204,9 @@ Public Class FormDataLogging
             arrayTagNames(intIndex * 5 + 3) = strTagComputerName & "Data Logging.Trigger.Value"
             arrayTagNames(intIndex * 5 + 4) = strTagComputerName & "Data Logging.Trigger.Value"
 
-            arrayTagValues(intIndex * 5) = CInt(intIndex)
-            arrayTagValues(intIndex * 5 + 1) = CInt(intIndex)
-            arrayTagValues(intIndex * 5 + 2) = CInt(intIndex)
+            arrayTagValues(intIndex * 5) = intIndex
+            arrayTagValues(intIndex * 5 + 1) = intIndex
+            arrayTagValues(intIndex * 5 + 2) = intIndex
             arrayTagValues(intIndex * 5 + 3) = True
             arrayTagValues(intIndex * 5 + 4) = False
 

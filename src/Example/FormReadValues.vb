@@ -168,8 +168,8 @@ Public Class FormReadValues
 
         'Get something to use as a starting point for the compiler
 
-        Dim VarDouble As Double = CDbl(0)
-        Dim VarInteger As Integer = CInt(0)
+        Dim VarDouble As Double = 0
+        Dim VarInteger As Integer = 0
         Dim VarBoolean As Boolean = False
         Dim VarString As String = ""
 
@@ -341,10 +341,10 @@ Public Class FormReadValues
         'Get and array value from the OPCSysyems.NET DataValuesHashtable
 
         'Get a local value
-        Dim VarDouble As Double = CDbl(0)
-        Dim VarInteger As Integer = CInt(0)
+        Dim VarDouble As Double = 0
+        Dim VarInteger As Integer = 0
         Dim VarBoolean As Boolean = False
-        Dim VarString As String = CStr(Nothing)
+        Dim VarString As String = Nothing
 
         'Get value object from hashtable
         'First Lock SyncRoot to make the not atomic operation be onl

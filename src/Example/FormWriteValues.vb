@@ -38,10 +38,6 @@ Public Class FormWriteValues
             MessageBox.Show("The Tag array was null", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
 
-        Dim l As Integer = 0
-
-        l = resultsArray.GetLength(0)
-
         Dim i As Integer = 0
         Dim o As New StringBuilder
 
@@ -75,10 +71,6 @@ Public Class FormWriteValues
         If resultsArray Is Nothing Then
             MessageBox.Show("The Tag array was null", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
-
-        Dim l As Integer = 0
-
-        l = resultsArray.GetLength(0)
 
         Dim i As Integer = 0
         Dim o As New StringBuilder
@@ -115,10 +107,6 @@ Public Class FormWriteValues
         If resultsArray Is Nothing Then
             MessageBox.Show("The OPC Item Array or Values Array was null", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
-
-        Dim l As Integer = 0
-
-        l = resultsArray.GetLength(0)
 
         Dim i As Integer = 0
         Dim o As New StringBuilder
