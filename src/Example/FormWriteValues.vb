@@ -39,26 +39,26 @@ Public Class FormWriteValues
         End If
 
         Dim i As Integer = 0
-        Dim o As New StringBuilder
+        Dim resultsText As New StringBuilder
 
         For i = 0 To aTagArray.GetLength(0) - 1
-            o.Append(aTagArray(i))
-            o.Append(" = ")
+            resultsText.Append(aTagArray(i))
+            resultsText.Append(" = ")
             ' Results are read by tag position, so the tag and value arrays must keep the same
             ' length and order. A code not listed here leaves the line ending in " = " with no
             ' text.
             Select Case resultsArray(i)
                 Case 0
-                    o.Append("Success")
+                    resultsText.Append("Success")
                 Case 1
-                    o.Append("Not Reachable")
+                    resultsText.Append("Not Reachable")
                 Case 2
-                    o.Append("Invalid Array Size")
+                    resultsText.Append("Invalid Array Size")
             End Select
-            o.AppendLine()
+            resultsText.AppendLine()
         Next
 
-        MessageBox.Show(o.ToString, "Sync Write Results", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show(resultsText.ToString, "Sync Write Results", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub ButtonSyncWriteTagsWithConfirmation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSyncWriteTagsWithConfirmation.Click
@@ -73,26 +73,26 @@ Public Class FormWriteValues
         End If
 
         Dim i As Integer = 0
-        Dim o As New StringBuilder
+        Dim resultsText As New StringBuilder
 
         For i = 0 To aTagArray.GetLength(0) - 1
-            o.Append(aTagArray(i))
-            o.Append(" = ")
+            resultsText.Append(aTagArray(i))
+            resultsText.Append(" = ")
             ' Codes differ from SyncWriteTags: here 2 is Timeout and 3 is Invalid Array Size.
             Select Case resultsArray(i)
                 Case 0
-                    o.Append("Success")
+                    resultsText.Append("Success")
                 Case 1
-                    o.Append("Not Reachable")
+                    resultsText.Append("Not Reachable")
                 Case 2
-                    o.Append("Timeout")
+                    resultsText.Append("Timeout")
                 Case 3
-                    o.Append("Invalid Array Size")
+                    resultsText.Append("Invalid Array Size")
             End Select
-            o.AppendLine()
+            resultsText.AppendLine()
         Next
 
-        MessageBox.Show(o.ToString, "Sync Write with Confirmations Results", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show(resultsText.ToString, "Sync Write with Confirmations Results", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub ButtonWriteOPCItems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonWriteOPCItems.Click
@@ -109,27 +109,27 @@ Public Class FormWriteValues
         End If
 
         Dim i As Integer = 0
-        Dim o As New StringBuilder
+        Dim resultsText As New StringBuilder
 
         For i = 0 To aTagArray.GetLength(0) - 1
-            o.Append(aTagArray(i))
-            o.Append(" = ")
+            resultsText.Append(aTagArray(i))
+            resultsText.Append(" = ")
             ' Here code 1 means Failure rather than Not Reachable; 2 and 3 match the confirmation
             ' write.
             Select Case resultsArray(i)
                 Case 0
-                    o.Append("Success")
+                    resultsText.Append("Success")
                 Case 1
-                    o.Append("Failure")
+                    resultsText.Append("Failure")
                 Case 2
-                    o.Append("Timeout")
+                    resultsText.Append("Timeout")
                 Case 3
-                    o.Append("Invalid Array Size")
+                    resultsText.Append("Invalid Array Size")
             End Select
-            o.AppendLine()
+            resultsText.AppendLine()
         Next
 
-        MessageBox.Show(o.ToString, "WriteOPCItems Results", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show(resultsText.ToString, "WriteOPCItems Results", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub ButtonWriteOPCItemsWithoutResults_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonWriteOPCItemsWithoutResults.Click
