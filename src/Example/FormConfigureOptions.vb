@@ -4,15 +4,15 @@ Public Class FormConfigureOptions
         ' needed.
         Cursor.Current = Cursors.WaitCursor
 
-        Dim NetworkNode() As String = Nothing
+        Dim NetworkNodes() As String = Nothing
 
         ComboBoxNetworkNodes.Items.Clear()
         ComboBoxNetworkNodes.Items.Add("localhost")
         ComboBoxNetworkNodes.Items.Add("www.opcsystemsserver.com")
-        NetworkNode = OPCSystemsComponent1.GetNetworkNodes()
-        If NetworkNode.GetLength(0) >= 1 Then
-            For Each NetworkNode_item As String In NetworkNode
-                ComboBoxNetworkNodes.Items.Add(NetworkNode_item)
+        NetworkNodes = OPCSystemsComponent1.GetNetworkNodes()
+        If NetworkNodes.GetLength(0) >= 1 Then
+            For Each NetworkNode As String In NetworkNodes
+                ComboBoxNetworkNodes.Items.Add(NetworkNode)
             Next
         End If
         ' After Clear the index is -1, so setting 0 raises SelectedIndexChanged and copies
